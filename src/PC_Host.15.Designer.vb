@@ -1,0 +1,55 @@
+Partial Class PC_Host
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ComboBox_Preset_Serial_SeqNo_CH1 As ComboBox
+    Friend WithEvents TextBox34 As TextBox
+    Friend WithEvents TextBox39 As TextBox
+    Friend WithEvents Panel18 As Panel
+    Friend WithEvents ComboBox_Preset_Serial_Repeat_CH0 As ComboBox
+    Friend WithEvents TextBox41 As TextBox
+    Friend WithEvents Button_Preset_Down3db_CH0 As Button
+    Friend WithEvents Button_Preset_Up3db_CH0 As Button
+    Friend WithEvents ComboBox_Preset_Serial_Pitch As ComboBox
+    Friend WithEvents TextBox42 As TextBox
+    Friend WithEvents ComboBox_Preset_Serial_Speed As ComboBox
+    Friend WithEvents TextBox48 As TextBox
+    Friend WithEvents ComboBox_Preset_Serial_Volume_CH0 As ComboBox
+    Friend WithEvents TextBox54 As TextBox
+    Friend WithEvents ComboBox_Preset_Serial_SeqNo_CH0 As ComboBox
+    Friend WithEvents TextBox55 As TextBox
+    Friend WithEvents TextBox21 As TextBox
+    Friend WithEvents Panel16 As Panel
+    Friend WithEvents PictureBox_Q_preset_KEYCODE As PictureBox
+    Friend WithEvents Button_set_Preset_KEYCODE As Button
+    Friend WithEvents Button_Set_SoundROM_Preset As Button
+    Friend WithEvents TextBox30 As TextBox
+    Friend WithEvents ComboBox_Preset_Serial_Language As ComboBox
+    Friend WithEvents TextBox88 As TextBox
+    Friend WithEvents Panel19 As Panel
+    Friend WithEvents TextBox77 As TextBox
+    Friend WithEvents TextBox80 As TextBox
+    Friend WithEvents Panel9 As Panel
+    Friend WithEvents TextBox59 As TextBox
+    Friend WithEvents TextBox58 As TextBox
+    Friend WithEvents button_Preset_Mute_CH0 As Button
+    Friend WithEvents button_Preset_Play_CH0 As Button
+    Friend WithEvents button_Preset_Stop_CH0 As Button
+    Friend WithEvents button_Preset_Mute_CH1 As Button
+    Friend WithEvents button_Preset_Play_CH1 As Button
+    Friend WithEvents button_Preset_Stop_CH1 As Button
+    Friend WithEvents button_Mute_CH0 As Button
+    Friend WithEvents button_Play_CH0 As Button
+    Friend WithEvents button_Stop_CH0 As Button
+    Friend WithEvents button_Mute_CH1 As Button
+    Friend WithEvents button_Play_CH1 As Button
+    Friend WithEvents button_Stop_CH1 As Button
+    Friend WithEvents button_Update_PresetDemo As Button
+    Friend WithEvents button_Serial_ExeWrite0 As Button
+    Friend WithEvents button_Set_SpeakerStandalone As Button
+    Friend WithEvents button_BoardSetting As Button
+    Friend WithEvents button_Serial_Save_add0 As Button
+    Friend WithEvents button_Serial_Search_add0 As Button
+    Friend WithEvents button_Serial_Save_add3 As Button
+    Friend WithEvents button_Serial_Search_add3 As Button
+    Friend WithEvents button_Serial_ExeWrite3 As Button
+End Class
