@@ -38,7 +38,7 @@ Partial Public Class PC_Host
             ' The relative path resolves against the current working directory. A missing config
             ' is seeded from config_default.ini, so the read below always finds a file unless the
             ' default is also missing.
-            Dim config_path As String = "tools\config.ini"
+            Dim config_path As String = "tools/config.ini"
             If Not File.Exists(config_path) Then
                 File.Copy("config_default.ini", config_path, True)
             End If
@@ -110,7 +110,7 @@ Partial Public Class PC_Host
             ComboBox_SoundFlash.Enabled = True
             ComboBox_HostIF.Enabled = True
 
-            Dim config_path As String = "tools\config.ini"
+            Dim config_path As String = "tools/config.ini"
             If Not File.Exists(config_path) Then
                 File.Copy("config_default.ini", config_path, True)
             End If
@@ -560,17 +560,17 @@ button_Serial_Search_add2.Click, button_Serial_Search_add3.Click
                     Dim a() As String = s.Split(",")
                     Dim b() As String = a(1).Split("/")
 
-                    ComboBox_Serial_SeqNo_CH0.Items.Clear()
+                    ComboBox_Serial_SeqNo_CH1.Items.Clear()
                     For i = 0 To b.Length - 1
-                        ComboBox_Serial_SeqNo_CH0.Items.Add(b(i))
+                        ComboBox_Serial_SeqNo_CH1.Items.Add(b(i))
                     Next
 
-                ElseIf s.IndexOf("#WriteAddress," & SoundROM_Num) >= 0 Then
+                ElseIf s.IndexOf("#WriteAddress" & SoundROM_Num & ",") >= 0 Then
 
                     Dim a() As String = s.Split(",")
                     ComboBox_Serial_WriteAddress(SoundROM_Num).Text = a(1)
 
-                ElseIf s.IndexOf("#CommentAdd," & SoundROM_Num) >= 0 Then
+                ElseIf s.IndexOf("#CommentAdd" & SoundROM_Num & ",") >= 0 Then
 
                     Dim a() As String = s.Split(",")
                     TextBox_comment_add(SoundROM_Num).Text = a(1)
@@ -578,40 +578,40 @@ button_Serial_Search_add2.Click, button_Serial_Search_add3.Click
                 ElseIf s.IndexOf("#SerialVolCH0,") >= 0 Then
 
                     Dim a() As String = s.Split(",")
-                    ComboBox_Serial_Volume_CH0.Text = a(1)
+                    ComboBox_Serial_Volume_CH0.Text = Set_VOLUME_value2db(a(1))
 
                 ElseIf s.IndexOf("#SerialSpeed,") >= 0 Then
 
                     Dim a() As String = s.Split(",")
-                    ComboBox_Serial_Speed.Text = a(1)
+                    ComboBox_Serial_Speed.Text = Set_SPEED_value2percent(a(1))
 
 
                 ElseIf s.IndexOf("#SerialPitch,") >= 0 Then
 
                     Dim a() As String = s.Split(",")
-                    ComboBox_Serial_Pitch.Text = a(1)
+                    ComboBox_Serial_Pitch.Text = Set_PITCH_value2percent(a(1))
 
                 ElseIf s.IndexOf("#SerialVolCH1,") >= 0 Then
 
                     Dim a() As String = s.Split(",")
-                    ComboBox_Serial_Volume_CH1.Text = a(1)
+                    ComboBox_Serial_Volume_CH1.Text = Set_VOLUME_value2db(a(1))
 
                 ElseIf s.IndexOf("#SerialRepeatCH0,") >= 0 Then
 
                     Dim a() As String = s.Split(",")
-                    ComboBox_Serial_Repeat_CH0.Text = a(1)
+                    ComboBox_Serial_Repeat_CH0.Text = Set_REPEAT_value2times(a(1))
 
                 ElseIf s.IndexOf("#SerialRepeatCH1,") >= 0 Then
 
                     Dim a() As String = s.Split(",")
-                    ComboBox_Serial_Repeat_CH1.Text = a(1)
+                    ComboBox_Serial_Repeat_CH1.Text = Set_REPEAT_value2times(a(1))
 
 
 
                 ElseIf s.IndexOf("#Serial_Tone_Repeat,") >= 0 Then
 
                     Dim a() As String = s.Split(",")
-                    ComboBox_Serial0_rep.Text = a(1)
+                    ComboBox_Serial0_rep.Text = Set_REPEAT_value2times(a(1))
 
                 ElseIf s.IndexOf("Serial_TONE,") >= 0 Then
 
@@ -644,7 +644,6 @@ button_Serial_Search_add2.Click, button_Serial_Search_add3.Click
         Dim Playlist_Name As String
 
 
-        TextBox_Serial_SoundROM(SoundROM_Num).Text = Playlist_Name
         Playlist_Name = TextBox_Serial_SoundROM(SoundROM_Num).Text.Replace("ROMImage", "PlayList")
         Playlist_Name = Playlist_Name.Replace(".bin", ".txt")
 
@@ -697,8 +696,6 @@ button_Serial_Search_add2.Click, button_Serial_Search_add3.Click
         ' The tab is matched by its caption text.
         If TabControl1.SelectedTab.Text = "Serial Interface" Then
 
-            TextBox_Serial_SoundROM(SoundROM_Num).Text = Playlist_Name
-
             Dim Playlist2 As String() = File.ReadAllLines(Playlist_Name)
             For Each s As String In Playlist2
 
@@ -722,9 +719,9 @@ button_Serial_Search_add2.Click, button_Serial_Search_add3.Click
                     Dim a() As String = s.Split(",")
                     Dim b() As String = a(1).Split("/")
 
-                    ComboBox_Serial_SeqNo_CH0.Items.Clear()
+                    ComboBox_Serial_SeqNo_CH1.Items.Clear()
                     For i = 0 To b.Length - 1
-                        ComboBox_Serial_SeqNo_CH0.Items.Add(b(i))
+                        ComboBox_Serial_SeqNo_CH1.Items.Add(b(i))
                     Next
                 ElseIf s.IndexOf("#WriteAddress" & SoundROM_Num) >= 0 Then
 
@@ -739,33 +736,33 @@ button_Serial_Search_add2.Click, button_Serial_Search_add3.Click
                 ElseIf s.IndexOf("#SerialVolCH0,") >= 0 Then
 
                     Dim a() As String = s.Split(",")
-                    ComboBox_Serial_Volume_CH0.Text = a(1)
+                    ComboBox_Serial_Volume_CH0.Text = Set_VOLUME_value2db(a(1))
 
                 ElseIf s.IndexOf("#SerialSpeed,") >= 0 Then
 
                     Dim a() As String = s.Split(",")
-                    ComboBox_Serial_Speed.Text = a(1)
+                    ComboBox_Serial_Speed.Text = Set_SPEED_value2percent(a(1))
 
 
                 ElseIf s.IndexOf("#SerialPitch,") >= 0 Then
 
                     Dim a() As String = s.Split(",")
-                    ComboBox_Serial_Pitch.Text = a(1)
+                    ComboBox_Serial_Pitch.Text = Set_PITCH_value2percent(a(1))
 
                 ElseIf s.IndexOf("#SerialVolCH1,") >= 0 Then
 
                     Dim a() As String = s.Split(",")
-                    ComboBox_Serial_Volume_CH1.Text = a(1)
+                    ComboBox_Serial_Volume_CH1.Text = Set_VOLUME_value2db(a(1))
 
                 ElseIf s.IndexOf("#SerialRepeatCH0,") >= 0 Then
 
                     Dim a() As String = s.Split(",")
-                    ComboBox_Serial_Repeat_CH0.Text = a(1)
+                    ComboBox_Serial_Repeat_CH0.Text = Set_REPEAT_value2times(a(1))
 
                 ElseIf s.IndexOf("#SerialRepeatCH1,") >= 0 Then
 
                     Dim a() As String = s.Split(",")
-                    ComboBox_Serial_Repeat_CH1.Text = a(1)
+                    ComboBox_Serial_Repeat_CH1.Text = Set_REPEAT_value2times(a(1))
 
 
                 End If

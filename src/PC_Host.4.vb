@@ -481,8 +481,8 @@ Partial Public Class PC_Host
 
 
             ' An existing ROM in the Demo folder is kept and not replaced by a newer one.
-            If Not File.Exists("Demo" & SoundROM_Num & "\" & ROMFileName) Then
-                File.Copy(ROMPath, "Demo" & SoundROM_Num & "\" & ROMFileName, True)
+            If Not File.Exists("Demo" & SoundROM_Num & "/" & ROMFileName) Then
+                File.Copy(ROMPath, "Demo" & SoundROM_Num & "/" & ROMFileName, True)
             End If
 
             Dim playliststemp As String = "temp_playlist.txt"
@@ -549,7 +549,7 @@ Partial Public Class PC_Host
                 line1 = "#WriteAddress" & SoundROM_Num & "," & ComboBox_Serial_WriteAddress(SoundROM_Num).Text
                 sw.WriteLine(line1)
 
-                line1 = "#CommentAdd," & TextBox_comment_add(SoundROM_Num).Text
+                line1 = "#CommentAdd" & SoundROM_Num & "," & TextBox_comment_add(SoundROM_Num).Text
                 sw.WriteLine(line1)
 
             line1 = "#SerialVolCH0," & Set_VOLUME_db2value(ComboBox_Serial_Volume_CH0.Text)
@@ -576,19 +576,19 @@ Partial Public Class PC_Host
       End Using 'sw
             ' File.Copy without overwrite throws if the target exists, so the old playlist is
             ' deleted first.
-            If File.Exists("Demo" & SoundROM_Num & "\" & PlaylistFileName) Then
-                File.Delete("Demo" & SoundROM_Num & "\" & PlaylistFileName)
+            If File.Exists("Demo" & SoundROM_Num & "/" & PlaylistFileName) Then
+                File.Delete("Demo" & SoundROM_Num & "/" & PlaylistFileName)
             End If
 
             'Save playlist.txt
-            File.Copy(playliststemp, "Demo" & SoundROM_Num & "\" & PlaylistFileName)
+            File.Copy(playliststemp, "Demo" & SoundROM_Num & "/" & PlaylistFileName)
 
             'delete temp playlist
             File.Delete(playliststemp)
 
             ' The slot now points at the Demo copy, so later saves for this slot read the Demo
             ' playlist.
-            TextBox_Serial_SoundROM(SoundROM_Num).Text = "Demo" & SoundROM_Num & "\" & ROMFileName
+            TextBox_Serial_SoundROM(SoundROM_Num).Text = "Demo" & SoundROM_Num & "/" & ROMFileName
 
             MessageBox.Show("SoundROM is stored to Demo" & SoundROM_Num & " Folder", "OK", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -600,8 +600,8 @@ Partial Public Class PC_Host
 
         ' The config is rebuilt through a temporary file. Only the Serial_TONE and
         ' Serial_Tone_Repeat lines are replaced, and every other line is copied unchanged.
-        ConfigPath = "tools\config.ini"
-        ConfigPathTemp = "tools\temp_config.ini"
+        ConfigPath = "tools/config.ini"
+        ConfigPathTemp = "tools/temp_config.ini"
         If File.Exists(ConfigPathTemp) Then
             File.Delete(ConfigPathTemp)
         End If

@@ -10,8 +10,8 @@ Partial Public Class PC_Host
     ''' serves both as the key suffix and as the index into the slot control arrays.
     ''' </summary>
     Private Sub Save_to_Tool_Serial(ByVal SoundROM_Num As String)
-        Dim config_filename As String = "tools\config.ini"
-        Dim config_filename_temp As String = "tools\temp_config.ini"
+        Dim config_filename As String = "tools/config.ini"
+        Dim config_filename_temp As String = "tools/temp_config.ini"
         ' With append set to False the writer truncates anyway. This delete only removes a file
         ' left over from an earlier run.
         If File.Exists(config_filename_temp) Then
@@ -116,8 +116,8 @@ Partial Public Class PC_Host
         If File.Exists(playlistname) = True Then
             ' An existing copy in Standalone is kept. A ROM with the same file name from another
             ' folder is therefore not copied over it.
-            If File.Exists("Standalone\" & t_ROMname) = False Then
-                File.Copy(ROMname, "Standalone\" & t_ROMname, True)
+            If File.Exists("Standalone/" & t_ROMname) = False Then
+                File.Copy(ROMname, "Standalone/" & t_ROMname, True)
             End If
 
             ' "0" marks that no PLAY_LIST line was found. Both this method and
@@ -126,7 +126,7 @@ Partial Public Class PC_Host
             playlist_number_ch1_org = "0"
 
             Dim LineTemp As String = String.Empty
-            Dim t_filename As String = "Standalone" & "\temp_playlist.txt"
+            Dim t_filename As String = "Standalone" & "/temp_playlist.txt"
 
             Using writer As New StreamWriter(t_filename, False)
                 Dim config_account() As String = File.ReadAllLines(playlistname)
@@ -160,7 +160,7 @@ Partial Public Class PC_Host
 
                         ' set PlayList
                         LineTemp = "PLAY_LIST_CH1," _
-                            & Set_TONE_name2value(ComboBox_Standalone_SeqNo_CH0_0.Text) & "/" _
+                            & Set_TONE_name2value(ComboBox_Standalone_SeqNo_CH1_0.Text) & "/" _
                             & Set_TONE_name2value(ComboBox_Standalone_SeqNo_CH1_1.Text) & "/" _
                             & Set_TONE_name2value(ComboBox_Standalone_SeqNo_CH1_2.Text) & "/" _
                             & Set_TONE_name2value(ComboBox_Standalone_SeqNo_CH1_3.Text) & "/" _
@@ -373,14 +373,14 @@ Partial Public Class PC_Host
 
             End Using
 
-            If File.Exists("Standalone\" & t_playlistname) = True Then
-                File.Delete("Standalone\" & t_playlistname)
+            If File.Exists("Standalone/" & t_playlistname) = True Then
+                File.Delete("Standalone/" & t_playlistname)
             End If
-            File.Copy(t_filename, "Standalone\" & t_playlistname)
+            File.Copy(t_filename, "Standalone/" & t_playlistname)
 
             ' From now on the textbox names the Standalone copy. Later saves read the ROM and the
             ' rewritten playlist from that folder.
-            TextBox_Standalone_SoundROM.Text = "Standalone\" & t_ROMname
+            TextBox_Standalone_SoundROM.Text = "Standalone/" & t_ROMname
         Else
             MessageBox.Show("No playlist on ESPER2 output!! " & vbCrLf & "  Please create ROM and specify again." & vbCrLf & "  Please check Product Select on ESPER2", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return
@@ -392,8 +392,8 @@ Partial Public Class PC_Host
     ''' Save_to_Tool_Serial.
     ''' </summary>
     Private Sub Save_to_Tool_Standalone()
-        Dim config_filename As String = "tools\config.ini"
-        Dim config_filename_temp As String = "tools\temp_config.ini"
+        Dim config_filename As String = "tools/config.ini"
+        Dim config_filename_temp As String = "tools/temp_config.ini"
         If File.Exists(config_filename_temp) Then
             System.IO.File.Delete(config_filename_temp)
         End If
@@ -467,8 +467,8 @@ Partial Public Class PC_Host
     ''' existing file.
     ''' </summary>
     Private Sub Save_Preset()
-        Dim playlistname As String = "PresetDemo\preset_playlist.txt"
-        Dim t_playlistname As String = "PresetDemo\temp_preset_playlist.txt"
+        Dim playlistname As String = "PresetDemo/preset_playlist.txt"
+        Dim t_playlistname As String = "PresetDemo/temp_preset_playlist.txt"
         Dim LineTemp As String = String.Empty
 
         If File.Exists(t_playlistname) = True Then
@@ -488,7 +488,7 @@ Partial Public Class PC_Host
             writer.WriteLine(LineTemp)
             LineTemp = "#BuzzerOutput," & ComboBox_BuzzerOutput.Text
             writer.WriteLine(LineTemp)
-            LineTemp = "#BuzzerOutput," & ComboBox_PiezoPowerSupply.Text
+            LineTemp = "#BuzzerPower," & ComboBox_PiezoPowerSupply.Text
             writer.WriteLine(LineTemp)
 
         End Using

@@ -38,7 +38,7 @@ Partial Public Class PC_Host
         Dim myprocess As New System.Diagnostics.Process()
         ' With UseShellExecute off, this relative path is resolved against the current working
         ' directory.
-        myprocess.StartInfo.FileName = "tools\play_console_s1v3f35x_rev2.exe"
+        myprocess.StartInfo.FileName = "tools/play_console_s1v3f35x_rev2.exe"
         myprocess.StartInfo.Arguments = argument
         myprocess.StartInfo.CreateNoWindow = True
         myprocess.StartInfo.UseShellExecute = False
@@ -47,6 +47,42 @@ Partial Public Class PC_Host
         ' called from a UI event.
         myprocess.WaitForExit()
 
+    End Sub
+
+    ''' <summary>
+    ''' Sends one command of the board (play s, stop, write, param, set, ...) through the console
+    ''' tool, in the same form as Tone_S1V3F35x. A failed run is reported in an error box; the exit
+    ''' code is returned, 0 when the board took the command.
+    ''' </summary>
+    Public Function Command_S1V3F35x(command As String) As Integer
+        Dim myprocess As New System.Diagnostics.Process()
+        myprocess.StartInfo.FileName = "tools/play_console_s1v3f35x_rev2.exe"
+        myprocess.StartInfo.Arguments = String.Format(" {0} {1} {2} ", "-d 351", "-p " & command, "-i """ & ComboBox_HostIF.Text.Replace("""", "") & """ " & SPICLK)
+        myprocess.StartInfo.CreateNoWindow = True
+        myprocess.StartInfo.UseShellExecute = False
+        myprocess.StartInfo.RedirectStandardError = True
+        myprocess.Start()
+        Dim message As String = myprocess.StandardError.ReadToEnd()
+        myprocess.WaitForExit()
+        If myprocess.ExitCode <> 0 Then
+            MessageBox.Show("Error, " & message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
+        Return myprocess.ExitCode
+
+    End Function
+
+    Private Sub ExeWriteSoundROM(ByVal SoundROM_Num As String)
+        If Command_S1V3F35x("write """ & TextBox_Serial_SoundROM(SoundROM_Num).Text & """ " & ComboBox_Serial_WriteAddress(SoundROM_Num).Text) = 0 Then
+            MessageBox.Show("SoundROM is written to " & ComboBox_Serial_WriteAddress(SoundROM_Num).Text, "OK", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+    End Sub
+
+    Private Sub Button_PlayTone_Serial_Click(sender As Object, e As EventArgs) Handles Button_PlayTone_Serial.Click
+        Tone_S1V3F35x("play t", ComboBoxSerialFrequency(0).Text, ComboBoxSerialTime(0).Text, ComboBoxSerialInterval(0).Text,
+                      ComboBoxSerialFrequency(1).Text, ComboBoxSerialTime(1).Text, ComboBoxSerialInterval(1).Text,
+                      ComboBoxSerialFrequency(2).Text, ComboBoxSerialTime(2).Text, ComboBoxSerialInterval(2).Text,
+                      ComboBoxSerialFrequency(3).Text, ComboBoxSerialTime(3).Text, ComboBoxSerialInterval(3).Text,
+                      Set_REPEAT_times2value(ComboBox_Serial0_rep.Text))
     End Sub
 
     ''-------------------------------------------------------------------
@@ -316,21 +352,21 @@ Partial Public Class PC_Host
                     Check_out = "1" 'EMPTY Data
                     Exit For
                 End If
-            ElseIf (line.IndexOf("#Main_Comment,") >= 0) Then
+            ElseIf (line.IndexOf("#Serial_Comment,") >= 0) Then
                 Dim words As String() = line.Split(",")
                 If (TextBox_Comment.Text <> words(1)) Then
                     MessageBox.Show("Please Save before Execute", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Check_out = "1" 'EMPTY Data
                     Exit For
                 End If
-            ElseIf (line.IndexOf("#WriteAddress," & SoundROM_Num) >= 0) Then
+            ElseIf (line.IndexOf("#WriteAddress" & SoundROM_Num & ",") >= 0) Then
                 Dim words As String() = line.Split(",")
                 If (ComboBox_Serial_WriteAddress(SoundROM_Num).Text <> words(1)) Then
                     MessageBox.Show("Please Save before Execute", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Check_out = "1" 'EMPTY Data
                     Exit For
                 End If
-            ElseIf (line.IndexOf("#CommentAdd," & SoundROM_Num) >= 0) Then
+            ElseIf (line.IndexOf("#CommentAdd" & SoundROM_Num & ",") >= 0) Then
                 Dim words As String() = line.Split(",")
                 If (TextBox_comment_add(SoundROM_Num).Text <> words(1)) Then
                     MessageBox.Show("Please Save before Execute", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -500,26 +536,26 @@ Partial Public Class PC_Host
 
     End Sub
 
-    Private Sub Button_Preset_Up3db_CH0_Click(sender As Object, e As EventArgs)
+    Private Sub Button_Preset_Up3db_CH0_Click(sender As Object, e As EventArgs) Handles Button_Preset_Up3db_CH0.Click
 
 
         ComboBox_Preset_Serial_Volume_CH0.Text = Increase3db_CH0(ComboBox_Preset_Serial_Volume_CH0.Text)
     End Sub
 
-    Private Sub Button_Preset_Down3db_CH0_Click(sender As Object, e As EventArgs)
+    Private Sub Button_Preset_Down3db_CH0_Click(sender As Object, e As EventArgs) Handles Button_Preset_Down3db_CH0.Click
 
         ComboBox_Preset_Serial_Volume_CH0.Text = Decrease3db_CH0(ComboBox_Preset_Serial_Volume_CH0.Text)
 
     End Sub
 
-    Private Sub Button_Preset_Up3db_CH1_Click(sender As Object, e As EventArgs)
+    Private Sub Button_Preset_Up3db_CH1_Click(sender As Object, e As EventArgs) Handles Button_Preset_Up3db_CH1.Click
 
 
         ComboBox_Preset_Serial_Volume_CH1.Text = Increase3db_CH0(ComboBox_Preset_Serial_Volume_CH1.Text)
 
     End Sub
 
-    Private Sub Button_Preset_Down3db_CH1_Click(sender As Object, e As EventArgs)
+    Private Sub Button_Preset_Down3db_CH1_Click(sender As Object, e As EventArgs) Handles Button_Preset_Down3db_CH1.Click
 
         ComboBox_Preset_Serial_Volume_CH1.Text = Decrease3db_CH0(ComboBox_Preset_Serial_Volume_CH1.Text)
 

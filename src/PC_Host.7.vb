@@ -27,8 +27,8 @@ Partial Public Class PC_Host
             TextBox_comment_add(btn.Tag).Text = String.Empty
 
             ' These are relative paths, so they resolve against the current working directory.
-            Dim sFile As String = "tools\config.ini"
-            Dim sTempFile As String = "tools\temp_config.ini"
+            Dim sFile As String = "tools/config.ini"
+            Dim sTempFile As String = "tools/temp_config.ini"
 
             If IO.File.Exists(sTempFile) = True Then
                 IO.File.Delete(sTempFile)
@@ -101,8 +101,8 @@ Partial Public Class PC_Host
                 ComboBox_Standalone_Repeat_CH1(i).Text = repeat_value(0)
             Next
 
-            Dim sFile As String = "tools\config.ini"
-            Dim sTempFile As String = "tools\temp_config.ini"
+            Dim sFile As String = "tools/config.ini"
+            Dim sTempFile As String = "tools/temp_config.ini"
 
             If IO.File.Exists(sTempFile) = True Then
                 IO.File.Delete(sTempFile)
@@ -114,11 +114,11 @@ Partial Public Class PC_Host
                     If Line.IndexOf("StandalonePath,") >= 0 Then
                         writer.WriteLine("StandalonePath,")
                     ElseIf Line.IndexOf("Standalone_ROMComment") >= 0 Then
-                        writer.WriteLine("Standalone_ROMComment")
+                        writer.WriteLine("Standalone_ROMComment,")
                     ElseIf Line.IndexOf("StandaloneSize,") >= 0 Then
                         writer.WriteLine("StandaloneSize,")
                     ElseIf Line.IndexOf("StandaloneDate") >= 0 Then
-                        writer.WriteLine("StandaloneDate")
+                        writer.WriteLine("StandaloneDate,")
                     ElseIf Line.IndexOf("StandaloneKeycode") >= 0 Then
                         writer.WriteLine("StandaloneKeycode")
                     Else

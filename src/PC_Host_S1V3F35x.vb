@@ -505,6 +505,8 @@ Partial Public Class PC_Host
         Next
         ' Written without the "0x" prefix that WriteAddress_list uses.
         TextBox_Standalone_WriteAddress.Text = "00000000"
+        ' From here on a choice of flash rebuilds the lists filled above.
+        AddHandler ComboBox_SoundFlash.SelectedIndexChanged, AddressOf ComboBox_SoundFlash_SelectedIndexChanged
 
         ' Target address
         TargetAddress_list(0) = "SoundROM0"
@@ -582,7 +584,7 @@ Partial Public Class PC_Host
         TabControl1.ItemSize = New Size(250, 30)
 
         ' Read config data
-        config_path = "tools\config.ini"
+        config_path = "tools/config.ini"
         ' Both paths are relative to the current working directory, not the executable's folder.
         ' When tools\config.ini is missing, config_default.ini is copied into its place. If the
         ' default file or the tools folder is missing, File.Copy throws, and the exception is not
