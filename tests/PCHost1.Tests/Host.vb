@@ -11,7 +11,7 @@ Imports PC_Host1
 Public NotInheritable Class Host
     Implements IDisposable
 
-    Public Shared ReadOnly RunFolder As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../src/bin/Debug/net48"))
+    Public Shared ReadOnly RunFolder As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(Host).Assembly.Location), "../../../../../src/bin/Debug/net48"))
     Public ReadOnly Folder As String
     Public ReadOnly Form As PC_Host
     Public ReadOnly Boxes As New List(Of String)
