@@ -506,6 +506,35 @@ Partial Public Class PC_Host
     End Sub
 
     ''' <summary>
+    ''' Returns the preset ROM in PresetDemo (ROMImage_*.bin), or "" after saying there is none.
+    ''' </summary>
+    Private Function Get_PresetROM() As String
+        Dim preset_ROM() As String = Directory.GetFiles("PresetDemo", "ROMImage_*.bin")
+        If preset_ROM.Length = 0 Then
+            MessageBox.Show("No SoundROM", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return ""
+        End If
+        Return preset_ROM(0)
+    End Function
+
+    Private Sub button_Update_PresetDemo_Click(sender As Object, e As EventArgs) Handles button_Update_PresetDemo.Click
+        Dim preset_ROM As String = Get_PresetROM()
+        If preset_ROM = "" Then
+            Exit Sub
+        End If
+        Save_Preset()
+        Write_SoundROM(preset_ROM, "0x00000000")
+    End Sub
+
+    Private Sub button_Set_SpeakerStandalone_Click(sender As Object, e As EventArgs) Handles button_Set_SpeakerStandalone.Click
+        Dim preset_ROM As String = Get_PresetROM()
+        If preset_ROM = "" Then
+            Exit Sub
+        End If
+        Write_Parameter("PresetDemo/" & ComboBox_Product.Text & "_" & Path.GetFileName(preset_ROM))
+    End Sub
+
+    ''' <summary>
     ''' One handler serves four buttons. Each button's Tag is the slot index used for the control
     ''' arrays and passed on.
     ''' </summary>
@@ -569,6 +598,24 @@ Partial Public Class PC_Host
             MessageBox.Show("Error, Please try to select target SoundROM", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' STEP5: writes the parameter that STEP4 made, Standalone/&lt;product&gt;_&lt;ROM file name&gt;.
+    ''' </summary>
+    Private Sub button_Standalone_ExeWriteParameter_Click(sender As Object, e As EventArgs) Handles button_Standalone_ExeWriteParameter.Click
+        Write_Parameter("Standalone/" & ComboBox_Product.Text & "_" & Path.GetFileName(TextBox_Standalone_SoundROM.Text))
+    End Sub
+
+    ''' <summary>
+    ''' STEP6: writes the standalone ROM at the Start Address shown (without 0x).
+    ''' </summary>
+    Private Sub button_Standalone_ExeWrite_Click(sender As Object, e As EventArgs) Handles button_Standalone_ExeWrite.Click
+        If File.Exists(TextBox_Standalone_SoundROM.Text) = False Then
+            MessageBox.Show("No SoundROM", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+        Write_SoundROM(TextBox_Standalone_SoundROM.Text, "0x" & TextBox_Standalone_WriteAddress.Text)
     End Sub
 
 

@@ -72,8 +72,29 @@ Partial Public Class PC_Host
     End Function
 
     Private Sub ExeWriteSoundROM(ByVal SoundROM_Num As String)
-        If Command_S1V3F35x("write """ & TextBox_Serial_SoundROM(SoundROM_Num).Text & """ " & ComboBox_Serial_WriteAddress(SoundROM_Num).Text) = 0 Then
-            MessageBox.Show("SoundROM is written to " & ComboBox_Serial_WriteAddress(SoundROM_Num).Text, "OK", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Write_SoundROM(TextBox_Serial_SoundROM(SoundROM_Num).Text, ComboBox_Serial_WriteAddress(SoundROM_Num).Text)
+    End Sub
+
+    ''' <summary>
+    ''' Writes a SoundROM file into the sound flash at the address ("0x..."), as the serial slots,
+    ''' the standalone STEP6 and the preset update do.
+    ''' </summary>
+    Private Sub Write_SoundROM(SoundROM As String, Address As String)
+        If Command_S1V3F35x("write """ & SoundROM & """ " & Address) = 0 Then
+            MessageBox.Show("SoundROM is written to " & Address, "OK", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Writes a standalone parameter made by Create Parameter into embedded flash.
+    ''' </summary>
+    Private Sub Write_Parameter(Parameter As String)
+        If File.Exists(Parameter) = False Then
+            MessageBox.Show("Error, No Parameter,  Please Create Parameter (STEP4) first", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+        If Command_S1V3F35x("param """ & Parameter & """") = 0 Then
+            MessageBox.Show("Parameter is written to Embedded Flash", "OK", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
     End Sub
 
@@ -83,6 +104,154 @@ Partial Public Class PC_Host
                       ComboBoxSerialFrequency(2).Text, ComboBoxSerialTime(2).Text, ComboBoxSerialInterval(2).Text,
                       ComboBoxSerialFrequency(3).Text, ComboBoxSerialTime(3).Text, ComboBoxSerialInterval(3).Text,
                       Set_REPEAT_times2value(ComboBox_Serial0_rep.Text))
+    End Sub
+
+    ''' <summary>
+    ''' Target SoundROM: the chosen slot is played from its write address, and its playlist fills
+    ''' the settings and the Seq No lists.
+    ''' </summary>
+    Private Sub ComboBox_PlayAddress_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox_PlayAddress.SelectedIndexChanged
+        Dim SoundROM_Num As String = ComboBox_PlayAddress.SelectedIndex
+        If TextBox_Serial_SoundROM(SoundROM_Num).Text = "" Then
+            MessageBox.Show("No SoundROM", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+        Set_Text_to_Tool(SoundROM_Num)
+        StartAddress = ComboBox_Serial_WriteAddress(SoundROM_Num).Text
+    End Sub
+
+    Private Sub Button_Set_SoundROM_Click(sender As Object, e As EventArgs) Handles Button_Set_SoundROM.Click
+        If TOPEmpty_Check() = "1" Then
+            Exit Sub
+        End If
+        If ComboBox_PlayAddress.SelectedIndex < 0 OrElse TextBox_Serial_SoundROM(ComboBox_PlayAddress.SelectedIndex).Text = "" Then
+            MessageBox.Show("No SoundROM", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+        Set_SoundROM(StartAddress, TextBox_Serial_Size(ComboBox_PlayAddress.SelectedIndex).Text)
+    End Sub
+
+    ''' <summary>
+    ''' Reads the preset ROM's size, KEYCODE and Seq No lists, then sets it on the board.
+    ''' </summary>
+    Private Sub Button_Set_SoundROM_Preset_Click(sender As Object, e As EventArgs) Handles Button_Set_SoundROM_Preset.Click
+        If TOPEmpty_Check() = "1" Then
+            Exit Sub
+        End If
+        Dim preset_ROM As String = Get_PresetROM()
+        If preset_ROM = "" Then
+            Exit Sub
+        End If
+        Get_ROMinfo(preset_ROM)
+        preset_SoundROM_Address = "0x00000000"
+        preset_SoundROM_Size = SoundROMSize
+        For Each s As String In File.ReadAllLines(preset_ROM.Replace("ROMImage", "PlayList").Replace(".bin", ".txt"))
+            If s.IndexOf("KEYCODE,") >= 0 Then
+                preset_KEYCODE = s.Split(",")(1)
+            ElseIf s.IndexOf("PLAY_LIST_CH0,") >= 0 Then
+                ComboBox_Preset_Serial_SeqNo_CH0.Items.Clear()
+                ComboBox_Preset_Serial_SeqNo_CH0.Items.AddRange(s.Split(",")(1).Split("/"))
+            ElseIf s.IndexOf("PLAY_LIST_CH1,") >= 0 Then
+                ComboBox_Preset_Serial_SeqNo_CH1.Items.Clear()
+                ComboBox_Preset_Serial_SeqNo_CH1.Items.AddRange(s.Split(",")(1).Split("/"))
+            End If
+        Next
+        Set_SoundROM(preset_SoundROM_Address, preset_SoundROM_Size)
+    End Sub
+
+    ''' <summary>
+    ''' Sends the SoundROM's start address and size with the STEP1 output settings. Play, Stop,
+    ''' Mute, Volume, Speed and Pitch reach the board only once this has gone through.
+    ''' </summary>
+    Private Sub Set_SoundROM(SoundROM_Address As String, SoundROM_Size As String)
+        If Command_S1V3F35x("set " & SoundROM_Address & " " & SoundROM_Size & " """ & ComboBox_SoundMode.Text & """ """ & ComboBox_DACMode.Text & """ """ & ComboBox_BuzzerOutput.Text & """ """ & ComboBox_PiezoPowerSupply.Text & """") = 0 Then
+            set_init = 1
+        End If
+    End Sub
+
+    Private Sub Button_Set_KEYCODE_Click(sender As Object, e As EventArgs) Handles Button_Set_KEYCODE.Click
+        Dim KEYCODE As String = ""
+        If ComboBox_PlayAddress.SelectedIndex >= 0 Then
+            KEYCODE = TextBox_KEYCODE(ComboBox_PlayAddress.SelectedIndex).Text
+        End If
+        Set_KEYCODE(KEYCODE)
+    End Sub
+
+    Private Sub Button_set_Preset_KEYCODE_Click(sender As Object, e As EventArgs) Handles Button_set_Preset_KEYCODE.Click
+        Set_KEYCODE(preset_KEYCODE)
+    End Sub
+
+    Private Sub Set_KEYCODE(KEYCODE As String)
+        If KEYCODE = "" Then
+            MessageBox.Show("No KEYCODE", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+        Command_S1V3F35x("keycode " & KEYCODE)
+    End Sub
+
+    ''' <summary>
+    ''' Returns "1", after a warning, while no Set SoundROM has gone through.
+    ''' </summary>
+    Private Function SetSoundROM_Check() As String
+        If set_init <> "1" Then
+            MessageBox.Show("Please Set SoundROM", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Return "1"
+        End If
+        Return "0"
+    End Function
+
+    ''' <summary>
+    ''' The Play, Stop and Mute buttons' Tags are 0 and 1 for serial CH0 and CH1, 2 and 3 for preset
+    ''' CH0 and CH1; the channel sent is the Tag Mod 2.
+    ''' </summary>
+    Private Sub button_Play_Click(sender As Object, e As EventArgs) Handles button_Play_CH0.Click, button_Play_CH1.Click, button_Preset_Play_CH0.Click, button_Preset_Play_CH1.Click
+        Dim clicked_button As Button = sender
+        Dim SeqNo() As ComboBox = {ComboBox_Serial_SeqNo_CH0, ComboBox_Serial_SeqNo_CH1, ComboBox_Preset_Serial_SeqNo_CH0, ComboBox_Preset_Serial_SeqNo_CH1}
+        Dim Repeat() As ComboBox = {ComboBox_Serial_Repeat_CH0, ComboBox_Serial_Repeat_CH1, ComboBox_Preset_Serial_Repeat_CH0, ComboBox_Preset_Serial_Repeat_CH1}
+        If SetSoundROM_Check() = "1" Then
+            Exit Sub
+        End If
+        If SeqNo(clicked_button.Tag).Text = "" Then
+            MessageBox.Show("Please Set Seq No", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+        Command_S1V3F35x("play s " & (clicked_button.Tag Mod 2) & " " & SeqNo(clicked_button.Tag).Text & " " & Set_REPEAT_times2value(Repeat(clicked_button.Tag).Text))
+    End Sub
+
+    Private Sub button_Stop_Click(sender As Object, e As EventArgs) Handles button_Stop_CH0.Click, button_Stop_CH1.Click, button_Preset_Stop_CH0.Click, button_Preset_Stop_CH1.Click
+        Dim clicked_button As Button = sender
+        If SetSoundROM_Check() = "0" Then
+            Command_S1V3F35x("stop " & (clicked_button.Tag Mod 2))
+        End If
+    End Sub
+
+    Private Sub button_Mute_Click(sender As Object, e As EventArgs) Handles button_Mute_CH0.Click, button_Mute_CH1.Click, button_Preset_Mute_CH0.Click, button_Preset_Mute_CH1.Click
+        Dim clicked_button As Button = sender
+        If SetSoundROM_Check() = "0" Then
+            Command_S1V3F35x("mute " & (clicked_button.Tag Mod 2))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Volume, Speed and Pitch changes reach the board once a Set SoundROM has gone through; before
+    ''' that (the load, a Browse, a tab change) nothing is sent.
+    ''' </summary>
+    Private Sub ComboBox_Volume_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox_Serial_Volume_CH0.SelectedIndexChanged, ComboBox_Serial_Volume_CH1.SelectedIndexChanged, ComboBox_Preset_Serial_Volume_CH0.SelectedIndexChanged
+        If set_init = "1" Then
+            Command_S1V3F35x("volume " & If(sender Is ComboBox_Serial_Volume_CH1, 1, 0) & " " & Set_VOLUME_db2value(sender.Text))
+        End If
+    End Sub
+
+    Private Sub ComboBox_Speed_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox_Serial_Speed.SelectedIndexChanged, ComboBox_Preset_Serial_Speed.SelectedIndexChanged
+        If set_init = "1" Then
+            Command_S1V3F35x("speed " & Set_SPEED_percent2value(sender.Text))
+        End If
+    End Sub
+
+    Private Sub ComboBox_Pitch_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox_Serial_Pitch.SelectedIndexChanged, ComboBox_Preset_Serial_Pitch.SelectedIndexChanged
+        If set_init = "1" Then
+            Command_S1V3F35x("pitch " & Set_PITCH_percent2value(sender.Text))
+        End If
     End Sub
 
     ''-------------------------------------------------------------------

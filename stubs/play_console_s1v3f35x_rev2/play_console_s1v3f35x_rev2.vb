@@ -16,7 +16,7 @@ Module play_console_s1v3f35x_rev2
 
         Dim message As String = Carry_out(command, board)
         If message <> "" Then Return Refuse(message)
-        File.AppendAllText(Path.Combine(board, "board.log"), String.Join(" ", command) & Environment.NewLine)
+        File.AppendAllText(Path.Combine(board, "board.log"), String.Join(" ", command.Select(Function(word) If(word = "" OrElse word.Contains(" "), """" & word & """", word))) & Environment.NewLine)
         Return 0
     End Function
 
