@@ -125,4 +125,26 @@ Public Class StandaloneTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub J18_Tone_Generator_frequency_takes_digits_in_31_to_16000()
+        Using host As New Host()
+            host.Tab("Standalone")
+            Dim box As ComboBox = host.Find(Of ComboBox)("ComboBoxFrequency2_1")
+            Dim protectedMethod = Function(name As String) GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Dim letter As New KeyPressEventArgs("a"c), digit As New KeyPressEventArgs("7"c)
+            protectedMethod("OnKeyPress").Invoke(box, {letter})
+            protectedMethod("OnKeyPress").Invoke(box, {digit})
+            Assert.Equal({True, False}, {letter.Handled, digit.Handled})
+
+            box.Text = "16001"
+            protectedMethod("OnLostFocus").Invoke(box, {EventArgs.Empty})
+            Assert.Equal({"Tone Frequency must be 31 to 16000Hz)"}, host.Boxes)
+            Assert.Equal(Color.OrangeRed, box.BackColor)
+            box.Text = "31"
+            protectedMethod("OnLostFocus").Invoke(box, {EventArgs.Empty})
+            Assert.Equal(SystemColors.Window, box.BackColor)
+            Assert.Single(host.Boxes)
+        End Using
+    End Sub
+
 End Class
