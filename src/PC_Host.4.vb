@@ -74,10 +74,10 @@ Partial Public Class PC_Host
     ''' file is missing, nothing on the form changes.
     ''' </summary>
     Private Sub ReadPlaylist_Standalone(ByVal PlaylistPath_Standalone As String)
-        ' FromDirectory equals "Standalone" only when the ROM text box holds a relative path whose
-        ' folder is exactly Standalone. For any other path the volume, speed, pitch and
-        ' diff-volume boxes get fixed defaults instead of the file's values.
-        Dim FromDirectory As String = Path.GetDirectoryName(TextBox_Standalone_SoundROM.Text)
+        ' FromDirectory is the name of the folder that holds the ROM, for a relative or a full path.
+        ' Unless it is Standalone, the volume, speed, pitch and diff-volume boxes get fixed
+        ' defaults instead of the file's values.
+        Dim FromDirectory As String = Path.GetFileName(Path.GetDirectoryName(TextBox_Standalone_SoundROM.Text))
         If File.Exists(PlaylistPath_Standalone) Then
             Dim i As Integer
             Dim org_flag As String = 0

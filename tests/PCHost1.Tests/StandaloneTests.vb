@@ -46,6 +46,11 @@ Public Class StandaloneTests
             Assert.Contains("#org_PLAYLISTCH1,0x4/0x5", saved)
             Assert.Contains("TONE_1,440,10,5,880,10,5,440,10,5,880,20,0", saved)
             Assert.Contains("StandalonePath,Standalone/ROMImage_C2.bin", Config(host))
+            ' Browsing the saved ROM (the dialog gives a full path) brings the saved values back.
+            host.SetText("ComboBox_Standalone_Volume_CH1_2", "-12.0db")
+            host.SetText("ComboBox_Standalone_Speed2", "100%")
+            host.Click("button_Standalone_Search", host.InRun("Standalone/ROMImage_C2.bin"))
+            Assert.Equal({"-24.0db", "80%"}, {host.Text("ComboBox_Standalone_Volume_CH1_2"), host.Text("ComboBox_Standalone_Speed2")})
         End Using
         Using host As New Host(folder)
             Assert.Equal({"Standalone/ROMImage_C2.bin", "3000", Created()}, {host.Text("TextBox_Standalone_SoundROM"), host.Text("TextBox_Standalone_Size"), host.Text("TextBox_Standalone_Date")})
