@@ -440,8 +440,8 @@ button_Serial_Search_add2.Click, button_Serial_Search_add3.Click
             SoundROMtxt_name = file_name.Replace("ROMImage", "PlayList").Replace(".bin", ".txt")
 
             '新しいフォルダ検証
-            If file_name.Substring(0, 10) <> "ROMImage_C" And file_name.Substring(0, 10) <> "ROMImage_V" And
-             file_name.Substring(0, 10) <> "ROMImage_S" Then
+            If Not file_name.StartsWith("ROMImage_C") And Not file_name.StartsWith("ROMImage_V") And
+             Not file_name.StartsWith("ROMImage_S") Then
                 ' Reached when the name does not begin with ROMImage_C, ROMImage_V or ROMImage_S.
                 ' Nothing in the slot has been changed yet.
                 MessageBox.Show("Please check Product Setting on ESPER2, another project should be selected", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -477,6 +477,13 @@ button_Serial_Search_add2.Click, button_Serial_Search_add3.Click
                 End If
             End If
 
+            ' The playlist must sit next to the .bin file. Without it the slot keeps its previous
+            ' contents.
+            If Not File.Exists(SoundROMtxt_path) Then
+                MessageBox.Show("No playlist on ESPER2 output!! " & vbCrLf & "  Please create ROM and specify again." & vbCrLf & "  Please check Product Select on ESPER2", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
+
             ' The slot fields are written only after every check has passed. The slot number is
             ' text and is converted to an index here.
             TextBox_Serial_SoundROM(SoundROM_Num).Text = SoundROMbin_path
@@ -486,8 +493,6 @@ button_Serial_Search_add2.Click, button_Serial_Search_add3.Click
 
             ofd.Dispose()
 
-            ' The playlist must sit next to the .bin file. If it is missing, ReadAllLines throws
-            ' FileNotFoundException, and by then the slot already shows the new image.
             Dim Playlist As String() = File.ReadAllLines(SoundROMtxt_path)
             ' Keys are found by substring anywhere in a line and tested in this ElseIf order, so
             ' only the first matching key is applied. The value is the second comma field, and a

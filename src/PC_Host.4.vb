@@ -25,7 +25,7 @@ Partial Public Class PC_Host
 
             ' Only names starting with ROMImage_C, ROMImage_V or ROMImage_S pass. Any other name
             ' stops before the ROM is read.
-            If Not (SafeFileName.Substring(0, 10) = "ROMImage_C" Or SafeFileName.Substring(0, 10) = "ROMImage_V" Or SafeFileName.Substring(0, 10) = "ROMImage_S") Then
+            If Not (SafeFileName.StartsWith("ROMImage_C") Or SafeFileName.StartsWith("ROMImage_V") Or SafeFileName.StartsWith("ROMImage_S")) Then
                 MessageBox.Show("Please check Product Setting on ESPER2, unsupported project should be selected", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
@@ -172,7 +172,7 @@ Partial Public Class PC_Host
                         ' entry, such as "VOLUME_CH0,7E", fills only the first box.
                         Dim volumes_length As Int16 = 2
 
-                        If volumes.Length < 2 Then
+                        If volumes.Length < 3 Then
                             volumes_length = volumes.Length - 1
                         End If
 
@@ -194,7 +194,7 @@ Partial Public Class PC_Host
 
                         Dim volumes_length As Int16 = 2
 
-                        If volumes.Length < 2 Then
+                        If volumes.Length < 3 Then
                             volumes_length = volumes.Length - 1
                         End If
 
@@ -213,7 +213,7 @@ Partial Public Class PC_Host
 
                         Dim volumes_length As Int16 = 2
 
-                        If volumes.Length < 2 Then
+                        If volumes.Length < 3 Then
                             volumes_length = volumes.Length - 1
                         End If
 
@@ -232,7 +232,7 @@ Partial Public Class PC_Host
 
                         Dim volumes_length As Int16 = 2
 
-                        If volumes.Length < 2 Then
+                        If volumes.Length < 3 Then
                             volumes_length = volumes.Length - 1
                         End If
 

@@ -80,18 +80,21 @@ Partial Public Class PC_Host
     End Sub
 
     Private Sub PictureBox_Standalone_Save_Click(sender As Object, e As EventArgs) Handles button_Standalone_Save.Click
-        Standalone_Save()
-        ' This must run after Standalone_Save. That method sets playlist_number_ch0_org and
-        ' playlist_number_ch1_org, and points TextBox_Standalone_SoundROM at the Standalone copy
-        ' that is stored here as StandalonePath.
+        If Standalone_Save() = False Then
+            Exit Sub
+        End If
+        ' This must run after a save that went through. Standalone_Save sets
+        ' playlist_number_ch0_org and playlist_number_ch1_org, and points TextBox_Standalone_SoundROM
+        ' at the Standalone copy that is stored here as StandalonePath.
         Call Save_to_Tool_Standalone()
     End Sub
 
     ''' <summary>
     ''' Rewrites the playlist of the ROM named in TextBox_Standalone_SoundROM with the current
     ''' standalone settings. The result and a copy of the ROM go into the Standalone folder.
+    ''' Returns False when the save is refused.
     ''' </summary>
-    Private Sub Standalone_Save()
+    Private Function Standalone_Save() As Boolean
         Dim ROMname As String = String.Empty
         ROMname = TextBox_Standalone_SoundROM.Text
         Dim playlistname As String = String.Empty
@@ -109,7 +112,7 @@ Partial Public Class PC_Host
 
         ' A result of 1 stops the save before any file is read or written.
         If TOPEmpty_Check() = 1 Then
-            Exit Sub
+            Return False
         End If
 
         ' Without a playlist beside the ROM, nothing is copied or written.
@@ -383,9 +386,10 @@ Partial Public Class PC_Host
             TextBox_Standalone_SoundROM.Text = "Standalone/" & t_ROMname
         Else
             MessageBox.Show("No playlist on ESPER2 output!! " & vbCrLf & "  Please create ROM and specify again." & vbCrLf & "  Please check Product Select on ESPER2", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Return
+            Return False
         End If
-    End Sub
+        Return True
+    End Function
 
     ''' <summary>
     ''' Updates the Standalone_ keys of tools\config.ini with the same temp-then-replace steps as
@@ -580,9 +584,11 @@ Partial Public Class PC_Host
 
         If File.Exists(ROMname) = False Then
             MessageBox.Show("Error, No SoundROM,  Please try to select target SoundROM", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End If
         If File.Exists(playlistname) = False Then
             MessageBox.Show("Error, No Playlist,  Please try to select target SoundROM", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End If
 
         ' For product "P" and ROM file "ROMImage01.bin" the output is "P_ROMImage01.bin".
@@ -597,6 +603,7 @@ Partial Public Class PC_Host
         If psi.ExitCode = 1 Then
             MessageBox.Show("Error, Please try to select target SoundROM", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
+        psi.Dispose()
 
     End Sub
 

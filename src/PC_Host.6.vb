@@ -46,6 +46,7 @@ Partial Public Class PC_Host
         ' Blocks the calling thread until the console tool exits, which freezes the form when
         ' called from a UI event.
         myprocess.WaitForExit()
+        myprocess.Dispose()
 
     End Sub
 
@@ -55,19 +56,20 @@ Partial Public Class PC_Host
     ''' code is returned, 0 when the board took the command.
     ''' </summary>
     Public Function Command_S1V3F35x(command As String) As Integer
-        Dim myprocess As New System.Diagnostics.Process()
-        myprocess.StartInfo.FileName = "tools/play_console_s1v3f35x_rev2.exe"
-        myprocess.StartInfo.Arguments = String.Format(" {0} {1} {2} ", "-d 351", "-p " & command, "-i """ & ComboBox_HostIF.Text.Replace("""", "") & """ " & SPICLK)
-        myprocess.StartInfo.CreateNoWindow = True
-        myprocess.StartInfo.UseShellExecute = False
-        myprocess.StartInfo.RedirectStandardError = True
-        myprocess.Start()
-        Dim message As String = myprocess.StandardError.ReadToEnd()
-        myprocess.WaitForExit()
-        If myprocess.ExitCode <> 0 Then
-            MessageBox.Show("Error, " & message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        End If
-        Return myprocess.ExitCode
+        Using myprocess As New System.Diagnostics.Process()
+            myprocess.StartInfo.FileName = "tools/play_console_s1v3f35x_rev2.exe"
+            myprocess.StartInfo.Arguments = String.Format(" {0} {1} {2} ", "-d 351", "-p " & command, "-i """ & ComboBox_HostIF.Text.Replace("""", "") & """ " & SPICLK)
+            myprocess.StartInfo.CreateNoWindow = True
+            myprocess.StartInfo.UseShellExecute = False
+            myprocess.StartInfo.RedirectStandardError = True
+            myprocess.Start()
+            Dim message As String = myprocess.StandardError.ReadToEnd()
+            myprocess.WaitForExit()
+            If myprocess.ExitCode <> 0 Then
+                MessageBox.Show("Error, " & message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
+            Return myprocess.ExitCode
+        End Using
 
     End Function
 
@@ -665,6 +667,9 @@ Partial Public Class PC_Host
         Dim r As New RectangleF(e.Bounds.X, e.Bounds.Y + 6, e.Bounds.Width, e.Bounds.Height)
         sf.Alignment = StringAlignment.Center
         g.DrawString(TabControl1.TabPages(e.Index).Text, TabControl1.Font, foreBrush, r, sf)
+        backBrush.Dispose()
+        foreBrush.Dispose()
+        sf.Dispose()
     End Sub
 
     ''' <summary>
@@ -770,9 +775,9 @@ Partial Public Class PC_Host
     End Function
 
     Private Sub TextBox111_KeyPress(sender As Object, e As KeyPressEventArgs) Handles ComboBoxFrequency3_3.KeyPress, ComboBoxFrequency3_2.KeyPress, ComboBoxFrequency3_1.KeyPress, ComboBoxFrequency3_0.KeyPress, ComboBoxFrequency2_3.KeyPress, ComboBoxFrequency2_2.KeyPress, ComboBoxFrequency2_1.KeyPress, ComboBoxFrequency2_0.KeyPress, ComboBoxFrequency1_3.KeyPress, ComboBoxFrequency1_2.KeyPress, ComboBoxFrequency1_1.KeyPress, ComboBoxFrequency1_0.KeyPress
-        ' Only the digits 0 to 9 are accepted as typed characters. The frequency range is checked
-        ' when focus leaves the box.
-        If e.KeyChar < "0"c OrElse "9"c < e.KeyChar Then
+        ' Only the digits 0 to 9 are accepted as typed characters; control keys such as Backspace
+        ' still edit the box. The frequency range is checked when focus leaves the box.
+        If (e.KeyChar < "0"c OrElse "9"c < e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then
             e.Handled = True
         End If
     End Sub

@@ -59,12 +59,16 @@ Public Class SerialTests
         Using host As New Host()
             Dim esper As String = host.InRun("esper")
             host.Click("button_Serial_Search_add0", MakeROM(esper, "ROMImage_X1.bin", 100))
+            host.Click("button_Serial_Search_add0", MakeROM(esper, "a.bin", 100))
             host.Click("button_Serial_Search_add0", MakeROM(esper, "ROMImage_C2.bin", 100, &H12345678))
+            File.Delete(Playlist(MakeROM(esper, "ROMImage_C5.bin", 100)))
+            host.Click("button_Serial_Search_add0", host.InRun("esper/ROMImage_C5.bin"))
             host.SetText("ComboBox_SoundFlash", "Embedded Flash")
             host.Click("button_Serial_Search_add0", MakeROM(esper, "ROMImage_C3.bin", &H10000))
             host.SetText("ComboBox_Product", "S1V3F352")
             host.Click("button_Serial_Search_add0", MakeROM(esper, "ROMImage_C4.bin", &H28000))
-            Assert.Equal({"Please check Product Setting on ESPER2, another project should be selected", "This bin file is breken",
+            Assert.Equal({"Please check Product Setting on ESPER2, another project should be selected", "Please check Product Setting on ESPER2, another project should be selected",
+                          "This bin file is breken", "No playlist on ESPER2 output!! " & vbCrLf & "  Please create ROM and specify again." & vbCrLf & "  Please check Product Select on ESPER2",
                           "Please set < 64KB SoundROM size for S1V3F351", "Please set < 160KB SoundROM size for S1V3F352"}, host.Boxes)
             Assert.Equal("", host.Text("TextBox_Serial_SoundROM0"))
 

@@ -25,6 +25,16 @@ Public Class StandaloneTests
             Assert.Equal({"880", "200"}, {host.Text("ComboBoxFrequency1_3"), host.Text("ComboBoxTime1_3")})
             ' Not from Standalone/: not the file's volume, speed, pitch and volume diff.
             Assert.Equal({"- 0.5db", "115%", "110%", " 6db"}, {host.Text("ComboBox_Standalone_Volume_CH0_0"), host.Text("ComboBox_Standalone_Speed0"), host.Text("ComboBox_Standalone_Pitch0"), host.Text("ComboBox_DiffVolume")})
+
+            ' A name shorter than "ROMImage_C" is refused; lines of two entries in Standalone/ fill two boxes.
+            host.Click("button_Standalone_Search", MakeROM(host.InRun("esper"), "a.bin", 100))
+            Assert.Equal({"Please check Product Setting on ESPER2, unsupported project should be selected"}, host.Boxes)
+            Dim rom As String = MakeROM(host.InRun("Standalone"), "ROMImage_C8.bin", 100)
+            File.WriteAllLines(Playlist(rom), {"VOLUME_CH0,0x7C/0x78", "VOLUME_CH1,0x7E/0x77", "SPEED,110/95", "PITCH,105/95"})
+            host.Click("button_Standalone_Search", rom)
+            Assert.Equal({"- 1.5db", "- 3.5db", "- 6.0db", "- 4.0db", "95%", "85%", "105%", "90%"},
+                         {"ComboBox_Standalone_Volume_CH0_0", "ComboBox_Standalone_Volume_CH0_1", "ComboBox_Standalone_Volume_CH0_2", "ComboBox_Standalone_Volume_CH1_1",
+                          "ComboBox_Standalone_Speed1", "ComboBox_Standalone_Speed2", "ComboBox_Standalone_Pitch0", "ComboBox_Standalone_Pitch2"}.Select(Function(box) host.Text(box)))
         End Using
     End Sub
 
@@ -77,7 +87,7 @@ Public Class StandaloneTests
 
             File.Delete(host.InRun("Standalone/PlayList_C2.txt"))
             host.Click("button_CreateParameter")
-            Assert.Equal({"Error, No Playlist,  Please try to select target SoundROM", "Error, Please try to select target SoundROM"}, host.Boxes)
+            Assert.Equal({"Error, No Playlist,  Please try to select target SoundROM"}, host.Boxes)
         End Using
     End Sub
 
