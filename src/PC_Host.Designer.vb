@@ -872,14 +872,14 @@ Partial Class PC_Host
         Me.ComboBox_HostIF.Margin = New System.Windows.Forms.Padding(2)
         Me.ComboBox_HostIF.Name = "ComboBox_HostIF"
         Me.ComboBox_HostIF.Size = New System.Drawing.Size(200, 21)
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
-        Me.InitializeComponentPart6()
-        Me.InitializeComponentPart7()
-        Me.InitializeComponentPart8()
-        Me.InitializeComponentPart9()
-        Me.InitializeComponentPart10()
+        Me.InitializeSlotsAndCH1StepsLayout()
+        Me.InitializeCH0StepsAndPlayControlsLayout()
+        Me.InitializeButtonsAndBuzzerPatternsLayout()
+        Me.InitializeParametersAndTonesLayout()
+        Me.InitializeSerialAndStandaloneTabsLayout()
+        Me.InitializeStandaloneTabLayout()
+        Me.InitializeStepPicturesLayout()
+        Me.InitializePresetTabLayout()
+        Me.InitializeFormLayout()
     End Sub
 End Class

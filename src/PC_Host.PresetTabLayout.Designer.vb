@@ -6,7 +6,7 @@ Partial Class PC_Host
     'コード エディターを使って変更しないでください。
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart9()
+    Private Sub InitializePresetTabLayout()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(PC_Host))
         Me.PictureBox35.TabIndex = 405
         Me.PictureBox35.TabStop = False

@@ -5,7 +5,7 @@ Partial Class PC_Host
     'Windows フォーム デザイナーを使用して変更できます。  
     'コード エディターを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeSlotsAndCH1StepsLayout()
         Me.ComboBox_HostIF.TabIndex = 14
         Me.ToolTip1.SetToolTip(Me.ComboBox_HostIF, "available:SPI/Standalone on this tool")
         Me.ComboBox_SoundFlash.BackColor = System.Drawing.SystemColors.Window

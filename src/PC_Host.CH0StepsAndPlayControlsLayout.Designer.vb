@@ -5,7 +5,7 @@ Partial Class PC_Host
     'Windows フォーム デザイナーを使用して変更できます。  
     'コード エディターを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeCH0StepsAndPlayControlsLayout()
         Me.TextBox131.TabIndex = 320
         Me.TextBox131.Text = "0x6"
         Me.TextBox131.TextAlign = System.Windows.Forms.HorizontalAlignment.Center

@@ -2,7 +2,7 @@ Partial Class PC_Host
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeButtonsAndBuzzerPatternsLayout()
         Dim resources As ComponentModel.ComponentResourceManager = New ComponentModel.ComponentResourceManager(GetType(PC_Host))
         Me.ComboBox_Preset_Serial_Repeat_CH0.Name = "ComboBox_Preset_Serial_Repeat_CH0"
         Me.ComboBox_Preset_Serial_Repeat_CH0.Size = New System.Drawing.Size(170, 21)

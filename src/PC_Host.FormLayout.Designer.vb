@@ -5,7 +5,7 @@ Partial Class PC_Host
     'Windows フォーム デザイナーを使用して変更できます。  
     'コード エディターを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart10()
+    Private Sub InitializeFormLayout()
         TextBox59.Margin = New Padding(2)
         TextBox59.Name = "TextBox59"
         TextBox59.ReadOnly = True

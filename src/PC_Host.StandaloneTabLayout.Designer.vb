@@ -5,7 +5,7 @@ Partial Class PC_Host
     'Windows フォーム デザイナーを使用して変更できます。  
     'コード エディターを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart7()
+    Private Sub InitializeStandaloneTabLayout()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(PC_Host))
         Me.TextBox86.Name = "TextBox86"
         Me.TextBox86.ReadOnly = True

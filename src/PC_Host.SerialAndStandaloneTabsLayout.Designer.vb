@@ -2,7 +2,7 @@ Partial Class PC_Host
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart6()
+    Private Sub InitializeSerialAndStandaloneTabsLayout()
         Me.TextBox172.Text = "Created Date"
         Me.TextBox172.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
