@@ -688,50 +688,50 @@ Partial Public Class PC_Host
         Return gain_new
     End Function
     Private Sub Button_Up3db_CH0_Click(sender As Object, e As EventArgs) Handles Button_Up3db_CH0.Click
-        ComboBox_Serial_Volume_CH0.Text = Increase3db_CH0(ComboBox_Serial_Volume_CH0.Text)
+        ComboBox_Serial_Volume_CH0.Text = Increase3db(ComboBox_Serial_Volume_CH0.Text)
     End Sub
 
     ''************************************* 
     Private Sub Button_Down3db_CH0_Click(sender As Object, e As EventArgs) Handles Button_Down3db_CH0.Click
 
-        ComboBox_Serial_Volume_CH0.Text = Decrease3db_CH0(ComboBox_Serial_Volume_CH0.Text)
+        ComboBox_Serial_Volume_CH0.Text = Decrease3db(ComboBox_Serial_Volume_CH0.Text)
     End Sub
 
-    Private Sub Button_Up3db_CH1_Click_1(sender As Object, e As EventArgs) Handles Button_Up3db_CH1.Click
+    Private Sub Button_Up3db_CH1_Click(sender As Object, e As EventArgs) Handles Button_Up3db_CH1.Click
 
 
-        ComboBox_Serial_Volume_CH1.Text = Increase3db_CH0(ComboBox_Serial_Volume_CH1.Text)
+        ComboBox_Serial_Volume_CH1.Text = Increase3db(ComboBox_Serial_Volume_CH1.Text)
 
     End Sub
 
     Private Sub Button_Down3db_CH1_Click(sender As Object, e As EventArgs) Handles Button_Down3db_CH1.Click
 
-        ComboBox_Serial_Volume_CH1.Text = Decrease3db_CH0(ComboBox_Serial_Volume_CH1.Text)
+        ComboBox_Serial_Volume_CH1.Text = Decrease3db(ComboBox_Serial_Volume_CH1.Text)
 
     End Sub
 
     Private Sub Button_Preset_Up3db_CH0_Click(sender As Object, e As EventArgs) Handles Button_Preset_Up3db_CH0.Click
 
 
-        ComboBox_Preset_Serial_Volume_CH0.Text = Increase3db_CH0(ComboBox_Preset_Serial_Volume_CH0.Text)
+        ComboBox_Preset_Serial_Volume_CH0.Text = Increase3db(ComboBox_Preset_Serial_Volume_CH0.Text)
     End Sub
 
     Private Sub Button_Preset_Down3db_CH0_Click(sender As Object, e As EventArgs) Handles Button_Preset_Down3db_CH0.Click
 
-        ComboBox_Preset_Serial_Volume_CH0.Text = Decrease3db_CH0(ComboBox_Preset_Serial_Volume_CH0.Text)
+        ComboBox_Preset_Serial_Volume_CH0.Text = Decrease3db(ComboBox_Preset_Serial_Volume_CH0.Text)
 
     End Sub
 
     Private Sub Button_Preset_Up3db_CH1_Click(sender As Object, e As EventArgs) Handles Button_Preset_Up3db_CH1.Click
 
 
-        ComboBox_Preset_Serial_Volume_CH1.Text = Increase3db_CH0(ComboBox_Preset_Serial_Volume_CH1.Text)
+        ComboBox_Preset_Serial_Volume_CH1.Text = Increase3db(ComboBox_Preset_Serial_Volume_CH1.Text)
 
     End Sub
 
     Private Sub Button_Preset_Down3db_CH1_Click(sender As Object, e As EventArgs) Handles Button_Preset_Down3db_CH1.Click
 
-        ComboBox_Preset_Serial_Volume_CH1.Text = Decrease3db_CH0(ComboBox_Preset_Serial_Volume_CH1.Text)
+        ComboBox_Preset_Serial_Volume_CH1.Text = Decrease3db(ComboBox_Preset_Serial_Volume_CH1.Text)
 
     End Sub
 
@@ -739,7 +739,7 @@ Partial Public Class PC_Host
     ''' Moves one entry toward volume_db(0); indexes 0 and 1 both give volume_db(0). A gain not
     ''' found in entries 0 to 28 returns "0". Both channels and both preset boxes share this helper.
     ''' </summary>
-    Private Function Increase3db_CH0(gain As String) As String
+    Private Function Increase3db(gain As String) As String
         Dim gain_new As String
         gain_new = 0
 
@@ -758,7 +758,7 @@ Partial Public Class PC_Host
     ''' Moves one entry toward volume_db(28); indexes 27 and 28 both give volume_db(28). A gain not
     ''' found in entries 0 to 28 returns "0".
     ''' </summary>
-    Private Function Decrease3db_CH0(gain As String) As String
+    Private Function Decrease3db(gain As String) As String
         Dim gain_new As String
         gain_new = 0
 
@@ -774,7 +774,7 @@ Partial Public Class PC_Host
         Return gain_new
     End Function
 
-    Private Sub TextBox111_KeyPress(sender As Object, e As KeyPressEventArgs) Handles ComboBoxFrequency3_3.KeyPress, ComboBoxFrequency3_2.KeyPress, ComboBoxFrequency3_1.KeyPress, ComboBoxFrequency3_0.KeyPress, ComboBoxFrequency2_3.KeyPress, ComboBoxFrequency2_2.KeyPress, ComboBoxFrequency2_1.KeyPress, ComboBoxFrequency2_0.KeyPress, ComboBoxFrequency1_3.KeyPress, ComboBoxFrequency1_2.KeyPress, ComboBoxFrequency1_1.KeyPress, ComboBoxFrequency1_0.KeyPress
+    Private Sub ComboBoxFrequency_KeyPress(sender As Object, e As KeyPressEventArgs) Handles ComboBoxFrequency3_3.KeyPress, ComboBoxFrequency3_2.KeyPress, ComboBoxFrequency3_1.KeyPress, ComboBoxFrequency3_0.KeyPress, ComboBoxFrequency2_3.KeyPress, ComboBoxFrequency2_2.KeyPress, ComboBoxFrequency2_1.KeyPress, ComboBoxFrequency2_0.KeyPress, ComboBoxFrequency1_3.KeyPress, ComboBoxFrequency1_2.KeyPress, ComboBoxFrequency1_1.KeyPress, ComboBoxFrequency1_0.KeyPress
         ' Only the digits 0 to 9 are accepted as typed characters; control keys such as Backspace
         ' still edit the box. The frequency range is checked when focus leaves the box.
         If (e.KeyChar < "0"c OrElse "9"c < e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then
@@ -782,7 +782,7 @@ Partial Public Class PC_Host
         End If
     End Sub
 
-    Private Sub ComboBoxFrequency1_0_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxFrequency3_3.LostFocus, ComboBoxFrequency3_2.LostFocus, ComboBoxFrequency3_1.LostFocus, ComboBoxFrequency3_0.LostFocus, ComboBoxFrequency2_3.LostFocus, ComboBoxFrequency2_2.LostFocus, ComboBoxFrequency2_1.LostFocus, ComboBoxFrequency2_0.LostFocus, ComboBoxFrequency1_3.LostFocus, ComboBoxFrequency1_2.LostFocus, ComboBoxFrequency1_1.LostFocus, ComboBoxFrequency1_0.LostFocus
+    Private Sub ComboBoxFrequency_LostFocus(sender As Object, e As EventArgs) Handles ComboBoxFrequency3_3.LostFocus, ComboBoxFrequency3_2.LostFocus, ComboBoxFrequency3_1.LostFocus, ComboBoxFrequency3_0.LostFocus, ComboBoxFrequency2_3.LostFocus, ComboBoxFrequency2_2.LostFocus, ComboBoxFrequency2_1.LostFocus, ComboBoxFrequency2_0.LostFocus, ComboBoxFrequency1_3.LostFocus, ComboBoxFrequency1_2.LostFocus, ComboBoxFrequency1_1.LostFocus, ComboBoxFrequency1_0.LostFocus
         Dim cb As ComboBox
         Dim value As Int16
         cb = sender
@@ -801,7 +801,7 @@ Partial Public Class PC_Host
         cb.BackColor = SystemColors.Window
     End Sub
 
-    Private Sub ComboBox12_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox_Serial0_Tone0.LostFocus
+    Private Sub ComboBox_Serial0_Tone0_LostFocus(sender As Object, e As EventArgs) Handles ComboBox_Serial0_Tone0.LostFocus
     End Sub
 
 End Class

@@ -79,7 +79,7 @@ Partial Public Class PC_Host
         End If
 
     End Sub
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Standalone_clear.Click
+    Private Sub Standalone_clear_Click(sender As Object, e As EventArgs) Handles Standalone_clear.Click
         If MessageBox.Show("Really clear the current Standalone setting?", "Warning", MessageBoxButtons.OKCancel, MessageBoxIcon.Warning) <> vbCancel Then
 
             TextBox_Standalone_SoundROM.Text = String.Empty

@@ -79,7 +79,7 @@ Partial Public Class PC_Host
         End If
     End Sub
 
-    Private Sub PictureBox_Standalone_Save_Click(sender As Object, e As EventArgs) Handles button_Standalone_Save.Click
+    Private Sub button_Standalone_Save_Click(sender As Object, e As EventArgs) Handles button_Standalone_Save.Click
         If Standalone_Save() = False Then
             Exit Sub
         End If
@@ -542,7 +542,7 @@ Partial Public Class PC_Host
     ''' One handler serves four buttons. Each button's Tag is the slot index used for the control
     ''' arrays and passed on.
     ''' </summary>
-    Private Sub PictureBox_Serial_ExeWrite0_Click(sender As Object, e As EventArgs) Handles button_Serial_ExeWrite0.Click, button_Serial_ExeWrite1.Click, button_Serial_ExeWrite2.Click, button_Serial_ExeWrite3.Click
+    Private Sub button_Serial_ExeWrite_Click(sender As Object, e As EventArgs) Handles button_Serial_ExeWrite0.Click, button_Serial_ExeWrite1.Click, button_Serial_ExeWrite2.Click, button_Serial_ExeWrite3.Click
         Dim target_bt As Button = CType(sender, Button)
         If TextBox_Serial_SoundROM(target_bt.Tag).Text = "" Then
             MessageBox.Show("No SoundROM", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -566,7 +566,7 @@ Partial Public Class PC_Host
     ''' Runs the helper program on the standalone ROM and its playlist. The result goes to the
     ''' Standalone folder, named after the product and the ROM file.
     ''' </summary>
-    Private Sub PictureBox_CreateParameter_Click(sender As Object, e As EventArgs) Handles button_CreateParameter.Click
+    Private Sub button_CreateParameter_Click(sender As Object, e As EventArgs) Handles button_CreateParameter.Click
         Dim playlistname As String = String.Empty
         Dim ROMname As String = String.Empty
         Dim t_playlistname As String = String.Empty

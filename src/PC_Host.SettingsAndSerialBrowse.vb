@@ -316,7 +316,7 @@ Partial Public Class PC_Host
 
 #Region "PictureBox_BoardSetting"
 
-    Private Sub PictureBox_BoardSetting_Click(sender As Object, e As EventArgs) Handles button_BoardSetting.Click
+    Private Sub button_BoardSetting_Click(sender As Object, e As EventArgs) Handles button_BoardSetting.Click
 
         ' When TOPEmpty_Check returns "1", no dialog opens.
         If TOPEmpty_Check() = "1" Then
@@ -403,7 +403,7 @@ Partial Public Class PC_Host
 
     End Sub
 
-    Private Sub PictureBox_Serial_Search_add1_Click_1(sender As Object, e As EventArgs) Handles button_Serial_Search_add0.Click, button_Serial_Search_add1.Click,
+    Private Sub button_Serial_Search_Click(sender As Object, e As EventArgs) Handles button_Serial_Search_add0.Click, button_Serial_Search_add1.Click,
 button_Serial_Search_add2.Click, button_Serial_Search_add3.Click
 
         ' Each button's Tag holds its slot number as text, "0" to "3", and it indexes every

@@ -3,7 +3,7 @@ Imports System.IO
 Partial Public Class PC_Host
     Inherits Form
 
-    Private Sub PictureBox_Standalone_Search_Click(sender As Object, e As EventArgs) Handles button_Standalone_Search.Click
+    Private Sub button_Standalone_Search_Click(sender As Object, e As EventArgs) Handles button_Standalone_Search.Click
         Dim sound_datasize_h(4) As String
         Dim sound_datasize_l(4) As String
         Dim ROMPath As String
@@ -431,7 +431,7 @@ Partial Public Class PC_Host
         sizecheck = ERROR_flag
 
     End Function
-    Private Sub PictureBox_Serial_Save_add0_Click(sender As Object, e As EventArgs) Handles button_Serial_Save_add0.Click,
+    Private Sub button_Serial_Save_Click(sender As Object, e As EventArgs) Handles button_Serial_Save_add0.Click,
         button_Serial_Save_add3.Click,
         button_Serial_Save_add2.Click,
         button_Serial_Save_add1.Click
