@@ -87,7 +87,7 @@ Partial Public Class PC_Host
             TextBox_Standalone_Date.Text = String.Empty
 
             TextBox_KEYCODE_standalone.Text = String.Empty
-            TextBox_Standalne_ROMcomment.Text = String.Empty
+            TextBox_Standalone_ROMcomment.Text = String.Empty
 
             ' There are 15 sequence rows per channel, indices 0 to 14. Each resets to the first
             ' entry of its list.

@@ -24,9 +24,9 @@ Partial Class PC_Host
     Friend WithEvents ComboBox_CH0_2 As System.Windows.Forms.ComboBox
     Friend WithEvents ComboBox_CH0_1 As System.Windows.Forms.ComboBox
     Friend WithEvents ComboBox_CH0_0 As System.Windows.Forms.ComboBox
-    Friend WithEvents SerialInteface As System.Windows.Forms.TabPage
+    Friend WithEvents SerialInterface As System.Windows.Forms.TabPage
     Friend WithEvents Panel13 As System.Windows.Forms.Panel
-    Friend WithEvents TextBox_WriteSdoundROM As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_WriteSoundROM As System.Windows.Forms.TextBox
     Friend WithEvents SetPresetSpeakerParam As System.Windows.Forms.TabPage
     Friend WithEvents ComboBox_HostIF As ComboBox
     Friend WithEvents TextBox3 As TextBox
@@ -40,7 +40,7 @@ Partial Class PC_Host
     Friend WithEvents TextBox56 As TextBox
     Friend WithEvents Standalone As TabPage
     Friend WithEvents Panel3 As Panel
-    Friend WithEvents TextBox_StamdaloneParameter As TextBox
+    Friend WithEvents TextBox_StandaloneParameter As TextBox
     Friend WithEvents TextBox47 As TextBox
     Friend WithEvents Panel6 As Panel
     Friend WithEvents ComboBox_Standalone_SeqNo_CH1_14 As ComboBox

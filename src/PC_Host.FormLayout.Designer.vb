@@ -59,7 +59,7 @@ Partial Class PC_Host
         Panel_guide.ResumeLayout(False)
         Panel_guide.PerformLayout()
         TabControl1.ResumeLayout(False)
-        SerialInteface.ResumeLayout(False)
+        SerialInterface.ResumeLayout(False)
         Panel29.ResumeLayout(False)
         Panel29.PerformLayout()
         Panel30.ResumeLayout(False)

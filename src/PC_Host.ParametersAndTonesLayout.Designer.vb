@@ -580,7 +580,7 @@ Partial Class PC_Host
         '
         'TabControl1
         '
-        Me.TabControl1.Controls.Add(Me.SerialInteface)
+        Me.TabControl1.Controls.Add(Me.SerialInterface)
         Me.TabControl1.Controls.Add(Me.Standalone)
         Me.TabControl1.Controls.Add(Me.SetPresetSpeakerParam)
         Me.TabControl1.Font = New System.Drawing.Font("BIZ UDPゴシック", 10.2!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
@@ -591,20 +591,20 @@ Partial Class PC_Host
         Me.TabControl1.Size = New System.Drawing.Size(1100, 866)
         Me.TabControl1.TabIndex = 14
         '
-        'SerialInteface
+        'SerialInterface
         '
-        Me.SerialInteface.BackColor = System.Drawing.Color.LightBlue
-        Me.SerialInteface.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.SerialInteface.Controls.Add(Me.Panel29)
-        Me.SerialInteface.Controls.Add(Me.Panel13)
-        Me.SerialInteface.Controls.Add(Me.Panel7)
-        Me.SerialInteface.Location = New System.Drawing.Point(4, 27)
-        Me.SerialInteface.Margin = New System.Windows.Forms.Padding(2)
-        Me.SerialInteface.Name = "SerialInteface"
-        Me.SerialInteface.Padding = New System.Windows.Forms.Padding(2)
-        Me.SerialInteface.Size = New System.Drawing.Size(1092, 835)
-        Me.SerialInteface.TabIndex = 0
-        Me.SerialInteface.Text = "Serial Interface"
+        Me.SerialInterface.BackColor = System.Drawing.Color.LightBlue
+        Me.SerialInterface.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.SerialInterface.Controls.Add(Me.Panel29)
+        Me.SerialInterface.Controls.Add(Me.Panel13)
+        Me.SerialInterface.Controls.Add(Me.Panel7)
+        Me.SerialInterface.Location = New System.Drawing.Point(4, 27)
+        Me.SerialInterface.Margin = New System.Windows.Forms.Padding(2)
+        Me.SerialInterface.Name = "SerialInterface"
+        Me.SerialInterface.Padding = New System.Windows.Forms.Padding(2)
+        Me.SerialInterface.Size = New System.Drawing.Size(1092, 835)
+        Me.SerialInterface.TabIndex = 0
+        Me.SerialInterface.Text = "Serial Interface"
         '
         'Panel29
         '
@@ -789,7 +789,7 @@ Partial Class PC_Host
         Me.Panel13.Controls.Add(Me.Panel8)
         Me.Panel13.Controls.Add(Me.TextBox57)
         Me.Panel13.Controls.Add(Me.Panel4)
-        Me.Panel13.Controls.Add(Me.TextBox_WriteSdoundROM)
+        Me.Panel13.Controls.Add(Me.TextBox_WriteSoundROM)
         Me.Panel13.Location = New System.Drawing.Point(5, 10)
         Me.Panel13.Margin = New System.Windows.Forms.Padding(2)
         Me.Panel13.Name = "Panel13"

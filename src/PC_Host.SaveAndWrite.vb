@@ -371,7 +371,7 @@ Partial Public Class PC_Host
 
                 LineTemp = "#Standalone_Comment," & TextBox_Comment.Text
                 writer.WriteLine(LineTemp)
-                LineTemp = "#Standalone_ROMComment," & TextBox_Standalne_ROMcomment.Text
+                LineTemp = "#Standalone_ROMComment," & TextBox_Standalone_ROMcomment.Text
                 writer.WriteLine(LineTemp)
 
             End Using
@@ -448,7 +448,7 @@ Partial Public Class PC_Host
                     writer.WriteLine("StandaloneDate," & TextBox_Standalone_Date.Text)
 
                 ElseIf line.IndexOf("Standalone_ROMComment,") >= 0 Then
-                    writer.WriteLine("Standalone_ROMComment," & TextBox_Standalne_ROMcomment.Text)
+                    writer.WriteLine("Standalone_ROMComment," & TextBox_Standalone_ROMcomment.Text)
 
                 ElseIf (line.IndexOf("#org_PLAYLISTCH0,") >= 0) Then
                 ElseIf (line.IndexOf("#org_PLAYLISTCH1,") >= 0) Then

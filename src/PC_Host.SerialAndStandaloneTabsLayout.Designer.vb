@@ -310,19 +310,19 @@ Partial Class PC_Host
         Me.TextBox78.Text = "Comment"
         Me.TextBox78.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'TextBox_WriteSdoundROM
+        'TextBox_WriteSoundROM
         '
-        Me.TextBox_WriteSdoundROM.BackColor = System.Drawing.Color.LightCyan
-        Me.TextBox_WriteSdoundROM.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.TextBox_WriteSdoundROM.Font = New System.Drawing.Font("BIZ UDPゴシック", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.TextBox_WriteSdoundROM.ForeColor = System.Drawing.SystemColors.HotTrack
-        Me.TextBox_WriteSdoundROM.Location = New System.Drawing.Point(2, 2)
-        Me.TextBox_WriteSdoundROM.Margin = New System.Windows.Forms.Padding(2)
-        Me.TextBox_WriteSdoundROM.Name = "TextBox_WriteSdoundROM"
-        Me.TextBox_WriteSdoundROM.ReadOnly = True
-        Me.TextBox_WriteSdoundROM.Size = New System.Drawing.Size(350, 20)
-        Me.TextBox_WriteSdoundROM.TabIndex = 19
-        Me.TextBox_WriteSdoundROM.Text = "STEP2: Read/Write SoundROM"
+        Me.TextBox_WriteSoundROM.BackColor = System.Drawing.Color.LightCyan
+        Me.TextBox_WriteSoundROM.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.TextBox_WriteSoundROM.Font = New System.Drawing.Font("BIZ UDPゴシック", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.TextBox_WriteSoundROM.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.TextBox_WriteSoundROM.Location = New System.Drawing.Point(2, 2)
+        Me.TextBox_WriteSoundROM.Margin = New System.Windows.Forms.Padding(2)
+        Me.TextBox_WriteSoundROM.Name = "TextBox_WriteSoundROM"
+        Me.TextBox_WriteSoundROM.ReadOnly = True
+        Me.TextBox_WriteSoundROM.Size = New System.Drawing.Size(350, 20)
+        Me.TextBox_WriteSoundROM.TabIndex = 19
+        Me.TextBox_WriteSoundROM.Text = "STEP2: Read/Write SoundROM"
         '
         'Panel7
         '
@@ -702,12 +702,12 @@ Partial Class PC_Host
         Me.Panel3.Controls.Add(Me.TextBox_Standalone_SoundROM)
         Me.Panel3.Controls.Add(Me.TextBox161)
         Me.Panel3.Controls.Add(Me.TextBox160)
-        Me.Panel3.Controls.Add(Me.TextBox_Standalne_ROMcomment)
+        Me.Panel3.Controls.Add(Me.TextBox_Standalone_ROMcomment)
         Me.Panel3.Controls.Add(Me.TextBox_Standalone_Size)
         Me.Panel3.Controls.Add(Me.TextBox162)
         Me.Panel3.Controls.Add(Me.TextBox165)
         Me.Panel3.Controls.Add(Me.TextBox167)
-        Me.Panel3.Controls.Add(Me.TextBox_StamdaloneParameter)
+        Me.Panel3.Controls.Add(Me.TextBox_StandaloneParameter)
         Me.Panel3.Controls.Add(Me.TextBox47)
         Me.Panel3.Controls.Add(Me.Panel6)
         Me.Panel3.Controls.Add(Me.TextBox8)

@@ -93,7 +93,7 @@ Partial Public Class PC_Host
                 ElseIf s.IndexOf("Standalone_ROMComment,") >= 0 Then
 
                     Dim a() As String = s.Split(",")
-                    TextBox_Standalne_ROMcomment.Text = a(1)
+                    TextBox_Standalone_ROMcomment.Text = a(1)
 
 
                 End If

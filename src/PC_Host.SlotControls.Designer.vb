@@ -57,7 +57,7 @@ Partial Class PC_Host
     Friend WithEvents Panel15 As System.Windows.Forms.Panel
     Friend WithEvents TextBox_Standalone_SoundROM As System.Windows.Forms.TextBox
     Friend WithEvents TextBox160 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox_Standalne_ROMcomment As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Standalone_ROMcomment As System.Windows.Forms.TextBox
     Friend WithEvents TextBox162 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox163 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox_Serial_Date0 As System.Windows.Forms.TextBox

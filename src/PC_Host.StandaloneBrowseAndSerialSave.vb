@@ -88,7 +88,7 @@ Partial Public Class PC_Host
             Dim ch0_names As String = ""
             Dim ch1_names As String = ""
             TextBox_Comment.Text = ""
-            TextBox_Standalne_ROMcomment.Text = ""
+            TextBox_Standalone_ROMcomment.Text = ""
 
             'Read Original playlist flag
             For Each line As String In File.ReadAllLines(PlaylistPath_Standalone)
@@ -386,7 +386,7 @@ Partial Public Class PC_Host
                     TextBox_Comment.Text = columns(1)
                 ElseIf (line.IndexOf("Standalone_ROMComment,") >= 0) Then
                     Dim columns As String() = line.Split(",")
-                    TextBox_Standalne_ROMcomment.Text = columns(1)
+                    TextBox_Standalone_ROMcomment.Text = columns(1)
 
                 End If
             Next

@@ -140,16 +140,16 @@ Partial Class PC_Host
         Me.TextBox160.Text = "SoundROM Path"
         Me.TextBox160.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'TextBox_Standalne_ROMcomment
+        'TextBox_Standalone_ROMcomment
         '
-        Me.TextBox_Standalne_ROMcomment.BackColor = System.Drawing.SystemColors.Window
-        Me.TextBox_Standalne_ROMcomment.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox_Standalne_ROMcomment.Font = New System.Drawing.Font("BIZ UDPゴシック", 7.8!)
-        Me.TextBox_Standalne_ROMcomment.Location = New System.Drawing.Point(171, 82)
-        Me.TextBox_Standalne_ROMcomment.Margin = New System.Windows.Forms.Padding(2)
-        Me.TextBox_Standalne_ROMcomment.Name = "TextBox_Standalne_ROMcomment"
-        Me.TextBox_Standalne_ROMcomment.Size = New System.Drawing.Size(737, 20)
-        Me.TextBox_Standalne_ROMcomment.TabIndex = 241
+        Me.TextBox_Standalone_ROMcomment.BackColor = System.Drawing.SystemColors.Window
+        Me.TextBox_Standalone_ROMcomment.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TextBox_Standalone_ROMcomment.Font = New System.Drawing.Font("BIZ UDPゴシック", 7.8!)
+        Me.TextBox_Standalone_ROMcomment.Location = New System.Drawing.Point(171, 82)
+        Me.TextBox_Standalone_ROMcomment.Margin = New System.Windows.Forms.Padding(2)
+        Me.TextBox_Standalone_ROMcomment.Name = "TextBox_Standalone_ROMcomment"
+        Me.TextBox_Standalone_ROMcomment.Size = New System.Drawing.Size(737, 20)
+        Me.TextBox_Standalone_ROMcomment.TabIndex = 241
         '
         'TextBox162
         '
@@ -193,19 +193,19 @@ Partial Class PC_Host
         Me.TextBox167.Text = "Start Address  0x"
         Me.TextBox167.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'TextBox_StamdaloneParameter
+        'TextBox_StandaloneParameter
         '
-        Me.TextBox_StamdaloneParameter.BackColor = System.Drawing.Color.LightCyan
-        Me.TextBox_StamdaloneParameter.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.TextBox_StamdaloneParameter.Font = New System.Drawing.Font("BIZ UDPゴシック", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.TextBox_StamdaloneParameter.ForeColor = System.Drawing.SystemColors.HotTrack
-        Me.TextBox_StamdaloneParameter.Location = New System.Drawing.Point(2, 2)
-        Me.TextBox_StamdaloneParameter.Margin = New System.Windows.Forms.Padding(2)
-        Me.TextBox_StamdaloneParameter.Name = "TextBox_StamdaloneParameter"
-        Me.TextBox_StamdaloneParameter.ReadOnly = True
-        Me.TextBox_StamdaloneParameter.Size = New System.Drawing.Size(900, 20)
-        Me.TextBox_StamdaloneParameter.TabIndex = 235
-        Me.TextBox_StamdaloneParameter.Text = "STEP2: Parameter Setting for Standalone(Set Tone Signal(if necessary))"
+        Me.TextBox_StandaloneParameter.BackColor = System.Drawing.Color.LightCyan
+        Me.TextBox_StandaloneParameter.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.TextBox_StandaloneParameter.Font = New System.Drawing.Font("BIZ UDPゴシック", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.TextBox_StandaloneParameter.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.TextBox_StandaloneParameter.Location = New System.Drawing.Point(2, 2)
+        Me.TextBox_StandaloneParameter.Margin = New System.Windows.Forms.Padding(2)
+        Me.TextBox_StandaloneParameter.Name = "TextBox_StandaloneParameter"
+        Me.TextBox_StandaloneParameter.ReadOnly = True
+        Me.TextBox_StandaloneParameter.Size = New System.Drawing.Size(900, 20)
+        Me.TextBox_StandaloneParameter.TabIndex = 235
+        Me.TextBox_StandaloneParameter.Text = "STEP2: Parameter Setting for Standalone(Set Tone Signal(if necessary))"
         '
         'TextBox47
         '

@@ -57,7 +57,7 @@ Partial Public Class PC_Host
     ''' This is a String, not an array of ComboBox like its neighbours. It keeps whatever text was
     ''' last stored and never follows later edits in any combo box.
     ''' </summary>
-    Private CombpboxSerialRepeat As String
+    Private ComboBoxSerialRepeat As String
     ''' <summary>
     ''' Standalone volume has one box per channel for each suffix 0 to 2. Speed and Pitch have only
     ''' one box per suffix, shared by both channels. Index i across Volume_CH0, Volume_CH1, Speed
