@@ -323,8 +323,6 @@ Partial Public Class PC_Host
 
     Public Function Set_SPEED_value2percent(speed_description_in As String) As String
         Dim speed_out_temp As String
-        speed_out_temp = "100%"
-
         ' An unmatched input is returned unchanged, so text that is not in the table passes
         ' straight through.
         speed_out_temp = speed_description_in
@@ -341,7 +339,6 @@ Partial Public Class PC_Host
     Public Function Set_SPEED_percent2value(speed_value_in As String) As String
 
         Dim speed_out_temp As String
-        speed_out_temp = "0"
         speed_out_temp = speed_value_in
         For x = 0 To 11
             If speed_value_in = speed_percent(x) Then
@@ -359,7 +356,6 @@ Partial Public Class PC_Host
     Public Function Set_PITCH_value2percent(pitch_description_in As String) As String
 
         Dim pitch_out_temp As String
-        pitch_out_temp = "100%"
         pitch_out_temp = pitch_description_in
         For x = 0 To 11
             If pitch_description_in = pitch_value(x) Then
@@ -374,7 +370,6 @@ Partial Public Class PC_Host
     Public Function Set_PITCH_percent2value(pitch_value_in As String) As String
 
         Dim pitch_out_temp As String
-        pitch_out_temp = "0"
         pitch_out_temp = pitch_value_in
         For x = 0 To 11
             If pitch_value_in = pitch_percent(x) Then
@@ -391,7 +386,6 @@ Partial Public Class PC_Host
     ' Convert Repeat between times and value 
     Public Function Set_REPEAT_value2times(repeat_description_in As String) As String
         Dim repeat_times_out_temp As String
-        repeat_times_out_temp = "1(no repeat)"
         repeat_times_out_temp = repeat_description_in
         For x = 0 To 15
             If repeat_description_in = repeat_value(x) Then
@@ -405,7 +399,6 @@ Partial Public Class PC_Host
 
     Public Function Set_REPEAT_times2value(repeat_value_in As String) As String
         Dim repeat_value_out_temp As String
-        repeat_value_out_temp = "1"
         repeat_value_out_temp = repeat_value_in
         For x = 0 To 15
             If repeat_value_in = repeat_list(x) Then
@@ -620,9 +613,7 @@ Partial Public Class PC_Host
 
     '----------------------------------
     Public Sub Get_ROMinfo(SoundROM As String)
-        Dim SoundROM_Num As String
-        SoundROM_Num = SoundROM
-        Dim fs As New IO.FileStream(SoundROM_Num, IO.FileMode.Open, IO.FileAccess.Read)
+        Dim fs As New IO.FileStream(SoundROM, IO.FileMode.Open, IO.FileAccess.Read)
         ' The whole file is held in memory, and its length is also kept as SoundROMSize.
         Dim rdata(fs.Length - 1) As Byte
         SoundROMSize = fs.Length

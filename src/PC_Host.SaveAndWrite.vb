@@ -1,5 +1,3 @@
-Imports PC_Host1.GlobalVariable
-Imports PC_Host1.GlobalConst
 Imports System.IO
 
 Partial Public Class PC_Host
@@ -596,14 +594,14 @@ Partial Public Class PC_Host
         ' Each path is quoted so spaces survive. This yields: "<playlist>" "<ROM>" -d
         ' "Standalone\P_ROMImage01.bin", with two spaces after -d because the format adds one.
         Dim args As String = String.Format(" ""{0}"" ""{1}"" {2} ""{3}""", playlistname, ROMname, "-d ", "Standalone\" + outputfile)
-        Dim psi As System.Diagnostics.Process = System.Diagnostics.Process.Start("tools\create_parameters_s1v3f35x.exe", args)
+        Dim myprocess As System.Diagnostics.Process = System.Diagnostics.Process.Start("tools\create_parameters_s1v3f35x.exe", args)
         ' This blocks the UI thread until the helper exits.
-        psi.WaitForExit()
+        myprocess.WaitForExit()
         ' Only exit code 1 is reported; any other code passes silently.
-        If psi.ExitCode = 1 Then
+        If myprocess.ExitCode = 1 Then
             MessageBox.Show("Error, Please try to select target SoundROM", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
-        psi.Dispose()
+        myprocess.Dispose()
 
     End Sub
 

@@ -421,7 +421,6 @@ button_Serial_Search_add2.Click, button_Serial_Search_add3.Click
         '<FullPath>
         Dim SoundROMbin_path As String
         Dim SoundROMtxt_path As String
-        Dim SoundROMtxt_name As String
 
         ' For example, slot 2 starts in <current directory>\Demo2.
         ofd.InitialDirectory = Environment.CurrentDirectory & "\" & "Demo" & SoundROM_Num
@@ -437,7 +436,6 @@ button_Serial_Search_add2.Click, button_Serial_Search_add3.Click
             SoundROMtxt_path = SoundROMbin_path.Replace("ROMImage", "PlayList")
             SoundROMtxt_path = SoundROMtxt_path.Replace(".bin", ".txt")
             Dim file_name As String = ofd.SafeFileName
-            SoundROMtxt_name = file_name.Replace("ROMImage", "PlayList").Replace(".bin", ".txt")
 
             '新しいフォルダ検証
             If Not file_name.StartsWith("ROMImage_C") And Not file_name.StartsWith("ROMImage_V") And

@@ -4,12 +4,9 @@ Partial Public Class PC_Host
     Inherits Form
 
     Private Sub button_Standalone_Search_Click(sender As Object, e As EventArgs) Handles button_Standalone_Search.Click
-        Dim sound_datasize_h(4) As String
-        Dim sound_datasize_l(4) As String
         Dim ROMPath As String
         Dim PlaylistPath As String
         Dim SafeFileName As String
-        Dim PlaylistFileName As String
         Dim ofd As New OpenFileDialog()
         ofd.InitialDirectory = Environment.CurrentDirectory & "\Standalone"
         ofd.Filter = "SoundROM File(ROMImage_*.bin;)|ROMImage_*.bin|All Files(*.*)|*.*"
@@ -21,7 +18,6 @@ Partial Public Class PC_Host
             PlaylistPath = ROMPath.Replace("ROMImage", "PlayList")
             PlaylistPath = PlaylistPath.Replace(".bin", ".txt")
             SafeFileName = ofd.SafeFileName
-            PlaylistFileName = SafeFileName.Replace("ROMImage", "PlayList").Replace(".bin", ".txt")
 
             ' Only names starting with ROMImage_C, ROMImage_V or ROMImage_S pass. Any other name
             ' stops before the ROM is read.
@@ -85,8 +81,6 @@ Partial Public Class PC_Host
             Dim StandaloneStop_names As String
             Dim ch0_playlist As String = ""
             Dim ch1_playlist As String = ""
-            Dim ch0_names As String = ""
-            Dim ch1_names As String = ""
             TextBox_Comment.Text = ""
             TextBox_Standalone_ROMcomment.Text = ""
 
@@ -137,7 +131,6 @@ Partial Public Class PC_Host
             ' 1 and tone 2.
             StandaloneStop_names = ch0_playlist & "/" & StandaloneStop_name(0) & "/" & tone_name(0) & "/" & tone_name(1) & "/" & tone_name(2)
             ch0_docfile = StandaloneStop_names.Split("/")
-            ch0_names.Split("/")
 
             For i = 0 To 14
                 With ComboBox_Standalone_SeqNo_CH0(i)
@@ -149,7 +142,6 @@ Partial Public Class PC_Host
 
             StandaloneStop_names = ch1_playlist & "/" & StandaloneStop_name(0) & "/" & tone_name(0) & "/" & tone_name(1) & "/" & tone_name(2)
             ch1_docfile = StandaloneStop_names.Split("/")
-            ch1_names.Split("/")
 
             For i = 0 To 14
                 For j = 0 To ch1_docfile.Length - 1
@@ -400,12 +392,11 @@ Partial Public Class PC_Host
     ''' </summary>
     Private Function sizecheck(ByVal strVal2 As String) As String
         Dim ERROR_flag As String = 0
-        Dim message As String
 
         Try
             ' Convert.ToInt32 throws on non-digits or values beyond Int32. The Catch below turns
             ' either case into the error result.
-            Dim num As Decimal = Convert.ToInt32(strVal2, 10)
+            Dim num As Integer = Convert.ToInt32(strVal2, 10)
             If ComboBox_SoundFlash.Text = SoundFlash_list(0) Then
                 If ComboBox_Product.Text = Product_list(0) Then
                     If num >= &H10000 Then

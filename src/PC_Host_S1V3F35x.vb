@@ -660,30 +660,30 @@ Partial Public Class PC_Host
                             ' on text that is not a whole number in -32768..32767, and nothing
                             ' here catches it, so one bad field stops the rest of the load.
                             ' Parsing also normalises the text, so "0050" is shown as "50".
-                            ComboBoxSerialFrequency(i).Text = CType(Short.Parse(config_Serial_TONE(i * 3 + 1)), Integer)
-                            ComboBoxSerialTime(i).Text = CType(Short.Parse(config_Serial_TONE(i * 3 + 2)), Integer)
-                            ComboBoxSerialInterval(i).Text = CType(Short.Parse(config_Serial_TONE(i * 3 + 3)), Integer)
+                            ComboBoxSerialFrequency(i).Text = Short.Parse(config_Serial_TONE(i * 3 + 1))
+                            ComboBoxSerialTime(i).Text = Short.Parse(config_Serial_TONE(i * 3 + 2))
+                            ComboBoxSerialInterval(i).Text = Short.Parse(config_Serial_TONE(i * 3 + 3))
                         Next
                     ElseIf line.IndexOf("TONE_1,") >= 0 Then
                         config_TONE_1 = line.Split(",")
                         For i As Integer = 0 To 3
-                            ComboBoxFrequency1(i).Text = CType(Short.Parse(config_TONE_1(i * 3 + 1)), Integer)
-                            ComboBoxTime1(i).Text = CType(Short.Parse(config_TONE_1(i * 3 + 2)), Integer)
-                            ComboBoxInterval1(i).Text = CType(Short.Parse(config_TONE_1(i * 3 + 3)), Integer)
+                            ComboBoxFrequency1(i).Text = Short.Parse(config_TONE_1(i * 3 + 1))
+                            ComboBoxTime1(i).Text = Short.Parse(config_TONE_1(i * 3 + 2))
+                            ComboBoxInterval1(i).Text = Short.Parse(config_TONE_1(i * 3 + 3))
                         Next
                     ElseIf line.IndexOf("TONE_2,") >= 0 Then
                         config_TONE_2 = line.Split(",")
                         For i As Integer = 0 To 3
-                            ComboBoxFrequency2(i).Text = CType(Short.Parse(config_TONE_2(i * 3 + 1)), Integer)
-                            ComboBoxTime2(i).Text = CType(Short.Parse(config_TONE_2(i * 3 + 2)), Integer)
-                            ComboBoxInterval2(i).Text = CType(Short.Parse(config_TONE_2(i * 3 + 3)), Integer)
+                            ComboBoxFrequency2(i).Text = Short.Parse(config_TONE_2(i * 3 + 1))
+                            ComboBoxTime2(i).Text = Short.Parse(config_TONE_2(i * 3 + 2))
+                            ComboBoxInterval2(i).Text = Short.Parse(config_TONE_2(i * 3 + 3))
                         Next
                     ElseIf line.IndexOf("TONE_3,") >= 0 Then
                         config_TONE_3 = line.Split(",")
                         For i As Integer = 0 To 3
-                            ComboBoxFrequency3(i).Text = CType(Short.Parse(config_TONE_3(i * 3 + 1)), Integer)
-                            ComboBoxTime3(i).Text = CType(Short.Parse(config_TONE_3(i * 3 + 2)), Integer)
-                            ComboBoxInterval3(i).Text = CType(Short.Parse(config_TONE_3(i * 3 + 3)), Integer)
+                            ComboBoxFrequency3(i).Text = Short.Parse(config_TONE_3(i * 3 + 1))
+                            ComboBoxTime3(i).Text = Short.Parse(config_TONE_3(i * 3 + 2))
+                            ComboBoxInterval3(i).Text = Short.Parse(config_TONE_3(i * 3 + 3))
                         Next
                     End If
                 Next
